@@ -65,4 +65,42 @@ Partial Class form1
     Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents SuperWideTow As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents OvalShape17 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents LineShape22 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape23 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape24 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape27 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape28 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape29 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape30 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape31 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape32 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape33 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape36 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape37 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape38 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape39 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape40 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape41 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents RoT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Copyright As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Quit As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -4,6 +4,13 @@ Partial Class form1
     Public FeatherVector As Double
     Public StreamerDist_X_SB As Double
     Public StreamerDist_X_PS As Double
+    Public FeatherVector_LeadIn As Double
+    Public str_len_PS As Double
+    Public scl_add_d As Double
+    Public ang As Double
+    Public radians As Double
+    Public current As Double
+    Public Speed As Double
 
     Friend WithEvents Streamer_L As System.Windows.Forms.NumericUpDown
     Friend WithEvents Sep_Line As System.Windows.Forms.NumericUpDown
