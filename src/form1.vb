@@ -16,10 +16,9 @@ Partial Public Class form1
     Friend WithEvents WilliamsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
-    ''' Form1_Load carries no Handles clause, so it runs only where it is wired up or called; its
-    ''' sender and e are passed on to the menu handlers below.
+    ''' Runs when the form loads; its sender and e are passed on to the menu handlers below.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim D1 As Double
         Dim D2 As Double
@@ -68,7 +67,7 @@ Partial Public Class form1
         Button2.Visible = False
 
         Dim End_Date As Date
-        End_Date = CDate("31/12/2015")
+        End_Date = #12/31/2015#
         Dim Remaining_Days As TimeSpan
         Remaining_Days = End_Date.Subtract(System.DateTime.Today)
         Me.Text = "ClosePass_20   Demo 1.08"
