@@ -181,7 +181,7 @@ Partial Public Class form1
 
     End Sub
 
-    Private Sub Spur_Line_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Spur_Line.ValueChanged
+    Private Sub Spur_Line_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Spur_Line.ValueChanged, NumericUpDown1.ValueChanged, NumericUpDown2.ValueChanged
 
         StreamerDist_X()
 

@@ -700,6 +700,18 @@ Partial Public Class form1
 
     End Sub
 
+    Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.TextChanged, TextBox10.TextChanged, TextBox11.TextChanged, TextBox12.TextChanged
+        Dim box As TextBox = DirectCast(sender, TextBox)
+        Dim value As Double
+        If Not Double.TryParse(box.Text, value) OrElse value <= 0 Then
+            box.BackColor = Color.Red
+        Else
+            box.BackColor = Color.LemonChiffon
+
+        End If
+
+    End Sub
+
     Private Sub Button1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover
         ' With no streamers a message box shows instead of Form3. Form3 stays visible only while
         ' the pointer is over Button1, and MouseLeave hides it again.
@@ -747,6 +759,9 @@ Partial Public Class form1
         ' When the user clicks the Label, set it back to the left.
         Label22.Location = New Drawing.Point(-30, 120)
 
+    End Sub
+
+    Private Sub Label52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label52.Click
     End Sub
 
     Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label23.Click

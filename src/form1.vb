@@ -277,7 +277,7 @@ Partial Public Class form1
         End If
     End Sub
 
-    Private Sub RoT_Click(sender As Object, e As EventArgs) Handles RoT.Click
+    Private Sub RoT_Click(sender As Object, e As EventArgs) Handles RoT.Click, Towing.Click, AnchoringToolStripMenuItem.Click, SearchingToolStripMenuItem.Click
     End Sub
 
     Private Sub KPIToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles KPIToolStripMenuItem1.Click
@@ -289,6 +289,15 @@ Partial Public Class form1
         RateOfTurn_1.Button3.Show()
         RateOfTurn_1.Button3.Enabled = True
         RateOfTurn_1.Button4.Visible = False
+    End Sub
+
+    Private Sub KPIToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles KPIToolStripMenuItem2.Click
+
+        RateOfTurn_1.Show()
+        RateOfTurn_1.Size = New System.Drawing.Size(480, 600)
+        RateOfTurn_1.Button4.Show()
+        RateOfTurn_1.Button4.Enabled = True
+        RateOfTurn_1.Button3.Visible = False
     End Sub
 
     Private Sub Print_Click(sender As Object, e As EventArgs)
