@@ -1,24 +1,26 @@
-Imports System.Globalization
-Imports System.Threading
 Imports Microsoft.VisualBasic.PowerPacks
 
 Public Class StartTests
     Inherits FormTest
 
     <Fact>
-    Public Sub ExpiredDemoSaysSoAndCloses()
-        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
-        Try
-            Dim form As form1 = My.MyProject.Forms.form1
-            Dim texts As List(Of String) = Messages(Sub() form.Show())
+    Public Sub ExpiredDemoSaysSoAndClosesAfterReadingSavedChoices()
+        Settings.RegKeySave("HKEY_CURRENT_USER\Software\CPA\Streamer_No", "7")
+        Settings.RegKeySave("HKEY_CURRENT_USER\Software\CPA\Sep_Line", "75")
+        Settings.RegKeySave("HKEY_CURRENT_USER\Software\CPA\Helicopter", "aft")
+        Settings.RegKeySave("HKEY_CURRENT_USER\Software\CPA\Color", "Red")
+        Dim form As form1 = My.MyProject.Forms.form1
 
-            Assert.Equal("This Demo 1.08 expired  12/31/2015" & vbCr & "Contact: info@contact.example", Assert.Single(texts))
-            Assert.Equal("ClosePass_20   Demo 1.08", form.Text)
-            Assert.False(form.Visible)
-        Finally
-            Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        Dim texts As List(Of String) = Messages(Sub() form.Show())
+
+        Assert.Equal("This Demo 1.08 expired  12/31/2015" & vbCr & "Contact: info@contact.example", Assert.Single(texts))
+        Assert.Equal("ClosePass_20   Demo 1.08", form.Text)
+        Assert.False(form.Visible)
+        Assert.Equal({7D, 75D}, {form.Streamer_No.Value, form.Sep_Line.Value})
+        Assert.True(form.AftToolStripMenuItem1.Checked And Not form.ForcastleToolStripMenuItem1.Checked)
+        Assert.Equal(New Point(225, 373), form.OvalShape45.Location)
+        Assert.Equal(Color.Red, form.RectangleShape1.FillColor)
+        Assert.True(form.RedShipToolStripMenuItem.Checked And Not form.BlueShipToolStripMenuItem.Checked)
     End Sub
 
     <Fact>

@@ -1,4 +1,6 @@
+Imports System.Globalization
 Imports System.Reflection
+Imports System.Threading
 Imports Microsoft.Win32
 
 ' One form, one registry: the tests run one at a time.
@@ -13,8 +15,11 @@ Public MustInherit Class FormTest
 
     Private Const CpaKey As String = "Software\CPA"
     Private ReadOnly _saved As New Dictionary(Of String, Object)
+    Private ReadOnly _culture As CultureInfo = Thread.CurrentThread.CurrentCulture
 
+    ''' <summary>Numbers and dates read as in en-US; the registry values are noted to be put back.</summary>
     Protected Sub New()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
         Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(CpaKey)
             If key IsNot Nothing Then
                 For Each name As String In key.GetValueNames()
@@ -35,7 +40,7 @@ Public MustInherit Class FormTest
     ''' <summary>Runs the action, closing each message box it raises; returns their texts.</summary>
     Protected Shared Function Messages(action As Action) As List(Of String)
         Dim texts As New List(Of String)
-        Using timer As New Timer With {.Interval = 50}
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
                     For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -51,7 +56,22 @@ Public MustInherit Class FormTest
         Return texts
     End Function
 
+    ''' <summary>Raises a control's event as Windows would, through its On... method.</summary>
+    Protected Shared Sub Raise(control As Control, method As String)
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the form's timers run for a while.</summary>
+    Protected Shared Sub Pump(milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = _culture
         My.MyProject.Forms.form1 = Nothing
         My.MyProject.Forms.Form2 = Nothing
         My.MyProject.Forms.Form3 = Nothing
