@@ -45,6 +45,8 @@ Partial Class form1
         Me.Copyright = New System.Windows.Forms.ToolStripMenuItem()
         Me.Quit = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
+        Me.RectangleShape1 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
+        Me.OvalShape17 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.LineShape22 = New Microsoft.VisualBasic.PowerPacks.LineShape()
         Me.LineShape23 = New Microsoft.VisualBasic.PowerPacks.LineShape()
         Me.LineShape91 = New Microsoft.VisualBasic.PowerPacks.LineShape()
@@ -127,7 +129,6 @@ Partial Class form1
         Me.LineShape112 = New Microsoft.VisualBasic.PowerPacks.LineShape()
         Me.LineShape59 = New Microsoft.VisualBasic.PowerPacks.LineShape()
         Me.LineShape60 = New Microsoft.VisualBasic.PowerPacks.LineShape()
-        Me.OvalShape17 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.OvalShape45 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.OvalShape46 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.OvalShape41 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
@@ -176,7 +177,6 @@ Partial Class form1
         Me.OvalShape50 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.OvalShape49 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.OvalShape51 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
-        Me.RectangleShape1 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape5 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape7 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape9 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
@@ -440,9 +440,21 @@ Partial Class form1
         Me.ShapeContainer1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ShapeContainer1.Location = New System.Drawing.Point(0, 0)
         Me.ShapeContainer1.Name = "ShapeContainer1"
-        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.LineShape22, Me.LineShape23, Me.LineShape91, Me.LineShape92, Me.LineShape93, Me.LineShape94, Me.LineShape95, Me.LineShape96, Me.LineShape97, Me.LineShape19, Me.LineShape20, Me.LineShape17, Me.LineShape18, Me.LineShape25, Me.LineShape31, Me.LineShape32, Me.LineShape34, Me.LineShape38, Me.LineShape39, Me.LineShape83, Me.LineShape87, Me.LineShape84, Me.LineShape88, Me.LineShape1, Me.LineShape43, Me.LineShape2, Me.LineShape44, Me.LineShape3, Me.LineShape45, Me.LineShape4, Me.LineShape46, Me.LineShape5, Me.Lineshape47, Me.LineShape6, Me.LineShape48, Me.LineShape7, Me.LineShape49, Me.LineShape8, Me.LineShape50, Me.LineShape98, Me.LineShape99, Me.LineShape9, Me.LineShape51, Me.LineShape10, Me.LineShape52, Me.LineShape11, Me.LineShape53, Me.LineShape12, Me.LineShape54, Me.LineShape13, Me.LineShape55, Me.LineShape14, Me.LineShape56, Me.LineShape15, Me.LineShape57, Me.LineShape16, Me.LineShape58, Me.LineShape85, Me.LineShape89, Me.LineShape86, Me.LineShape90, Me.LineShape26, Me.LineShape29, Me.LineShape30, Me.LineShape35, Me.LineShape40, Me.LineShape41, Me.LineShape24, Me.LineShape27, Me.LineShape28, Me.LineShape33, Me.LineShape36, Me.LineShape37, Me.LineShape137, Me.LineShape100, Me.LineShape101, Me.LineShape102, Me.LineShape21, Me.LineShape42, Me.LineShape112, Me.LineShape59, Me.LineShape60, Me.OvalShape17, Me.OvalShape45, Me.OvalShape46, Me.OvalShape41, Me.OvalShape37, Me.OvalShape42, Me.OvalShape38, Me.OvalShape21, Me.OvalShape1, Me.OvalShape22, Me.OvalShape2, Me.OvalShape23, Me.OvalShape3, Me.OvalShape24, Me.OvalShape4, Me.OvalShape25, Me.OvalShape5, Me.OvalShape26, Me.OvalShape6, Me.OvalShape27, Me.OvalShape7, Me.OvalShape28, Me.OvalShape8, Me.OvalShape48, Me.OvalShape20, Me.OvalShape29, Me.OvalShape9, Me.OvalShape30, Me.OvalShape10, Me.OvalShape31, Me.OvalShape11, Me.OvalShape32, Me.OvalShape12, Me.OvalShape33, Me.OvalShape13, Me.OvalShape34, Me.OvalShape14, Me.OvalShape35, Me.OvalShape15, Me.OvalShape36, Me.OvalShape16, Me.OvalShape43, Me.OvalShape39, Me.OvalShape44, Me.OvalShape40, Me.OvalShape47, Me.OvalShape50, Me.OvalShape49, Me.OvalShape51, Me.RectangleShape1, Me.RectangleShape5, Me.RectangleShape7, Me.RectangleShape9, Me.RectangleShape10})
+        Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.RectangleShape1, Me.OvalShape17, Me.LineShape22, Me.LineShape23, Me.LineShape91, Me.LineShape92, Me.LineShape93, Me.LineShape94, Me.LineShape95, Me.LineShape96, Me.LineShape97, Me.LineShape19, Me.LineShape20, Me.LineShape17, Me.LineShape18, Me.LineShape25, Me.LineShape31, Me.LineShape32, Me.LineShape34, Me.LineShape38, Me.LineShape39, Me.LineShape83, Me.LineShape87, Me.LineShape84, Me.LineShape88, Me.LineShape1, Me.LineShape43, Me.LineShape2, Me.LineShape44, Me.LineShape3, Me.LineShape45, Me.LineShape4, Me.LineShape46, Me.LineShape5, Me.Lineshape47, Me.LineShape6, Me.LineShape48, Me.LineShape7, Me.LineShape49, Me.LineShape8, Me.LineShape50, Me.LineShape98, Me.LineShape99, Me.LineShape9, Me.LineShape51, Me.LineShape10, Me.LineShape52, Me.LineShape11, Me.LineShape53, Me.LineShape12, Me.LineShape54, Me.LineShape13, Me.LineShape55, Me.LineShape14, Me.LineShape56, Me.LineShape15, Me.LineShape57, Me.LineShape16, Me.LineShape58, Me.LineShape85, Me.LineShape89, Me.LineShape86, Me.LineShape90, Me.LineShape26, Me.LineShape29, Me.LineShape30, Me.LineShape35, Me.LineShape40, Me.LineShape41, Me.LineShape24, Me.LineShape27, Me.LineShape28, Me.LineShape33, Me.LineShape36, Me.LineShape37, Me.LineShape137, Me.LineShape100, Me.LineShape101, Me.LineShape102, Me.LineShape21, Me.LineShape42, Me.LineShape112, Me.LineShape59, Me.LineShape60, Me.OvalShape45, Me.OvalShape46, Me.OvalShape41, Me.OvalShape37, Me.OvalShape42, Me.OvalShape38, Me.OvalShape21, Me.OvalShape1, Me.OvalShape22, Me.OvalShape2, Me.OvalShape23, Me.OvalShape3, Me.OvalShape24, Me.OvalShape4, Me.OvalShape25, Me.OvalShape5, Me.OvalShape26, Me.OvalShape6, Me.OvalShape27, Me.OvalShape7, Me.OvalShape28, Me.OvalShape8, Me.OvalShape48, Me.OvalShape20, Me.OvalShape29, Me.OvalShape9, Me.OvalShape30, Me.OvalShape10, Me.OvalShape31, Me.OvalShape11, Me.OvalShape32, Me.OvalShape12, Me.OvalShape33, Me.OvalShape13, Me.OvalShape34, Me.OvalShape14, Me.OvalShape35, Me.OvalShape15, Me.OvalShape36, Me.OvalShape16, Me.OvalShape43, Me.OvalShape39, Me.OvalShape44, Me.OvalShape40, Me.OvalShape47, Me.OvalShape50, Me.OvalShape49, Me.OvalShape51, Me.RectangleShape5, Me.RectangleShape7, Me.RectangleShape9, Me.RectangleShape10})
         Me.ShapeContainer1.Size = New System.Drawing.Size(1180, 700)
         Me.ShapeContainer1.TabStop = False
+        '
+        'RectangleShape1
+        '
+        Me.RectangleShape1.FillColor = System.Drawing.Color.Blue
+        Me.RectangleShape1.Location = New System.Drawing.Point(112, 371)
+        Me.RectangleShape1.Size = New System.Drawing.Size(188, 36)
+        '
+        'OvalShape17
+        '
+        Me.OvalShape17.FillColor = System.Drawing.Color.Blue
+        Me.OvalShape17.Location = New System.Drawing.Point(92, 371)
+        Me.OvalShape17.Size = New System.Drawing.Size(40, 36)
         '
         'LineShape22
         '
@@ -1035,17 +1047,16 @@ Partial Class form1
         'LineShape100
         '
         Me.LineShape100.BorderColor = System.Drawing.Color.Green
-        Me.LineShape100.Visible = False
-        Me.LineShape100.X1 = 60
-        Me.LineShape100.X2 = 90
+        Me.LineShape100.X1 = 75
+        Me.LineShape100.X2 = 92
         Me.LineShape100.Y1 = 389
         Me.LineShape100.Y2 = 389
         '
         'LineShape101
         '
         Me.LineShape101.Visible = False
-        Me.LineShape101.X1 = 60
-        Me.LineShape101.X2 = 90
+        Me.LineShape101.X1 = 75
+        Me.LineShape101.X2 = 92
         Me.LineShape101.Y1 = 389
         Me.LineShape101.Y2 = 389
         '
@@ -1102,12 +1113,6 @@ Partial Class form1
         Me.LineShape60.X2 = 84
         Me.LineShape60.Y1 = 384
         Me.LineShape60.Y2 = 381
-        '
-        'OvalShape17
-        '
-        Me.OvalShape17.FillColor = System.Drawing.Color.Blue
-        Me.OvalShape17.Location = New System.Drawing.Point(92, 371)
-        Me.OvalShape17.Size = New System.Drawing.Size(40, 36)
         '
         'OvalShape45
         '
@@ -1400,12 +1405,6 @@ Partial Class form1
         Me.OvalShape51.Location = New System.Drawing.Point(82, 387)
         Me.OvalShape51.Size = New System.Drawing.Size(4, 4)
         Me.OvalShape51.Visible = False
-        '
-        'RectangleShape1
-        '
-        Me.RectangleShape1.FillColor = System.Drawing.Color.Blue
-        Me.RectangleShape1.Location = New System.Drawing.Point(112, 371)
-        Me.RectangleShape1.Size = New System.Drawing.Size(188, 36)
         '
         'RectangleShape5
         '
