@@ -37,7 +37,7 @@ Partial Class Form2
         Me.MinimizeBox = False
         Me.Name = "Form2"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Copyright"
+        Me.Text = "ClosePass_20   Demo 1.08"
         Me.ResumeLayout(False)
 
     End Sub

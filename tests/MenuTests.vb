@@ -89,7 +89,7 @@ Public Class MenuTests
 
         Dim about As Form2 = My.MyProject.Forms.Form2
         Assert.True(about.Visible)
-        Assert.Contains("ClosePass_20   Demo 1.08", about.Label1.Text)
+        Assert.Equal("ClosePass_20   Demo 1.08", about.Text)
         Assert.Contains("Contact: info@contact.example", about.Label1.Text)
     End Sub
 
