@@ -253,11 +253,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 276 + i
                     LineShape25.Y2 = 266 + i
                     LineShape19.Y1 = 276 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 500 + i)
                     LineShape18.Y2 = 500 + i
                     LineShape34.Y1 = 511 + i
                     LineShape20.Y2 = 500 + i
+                    LineShape20.Y1 = 393 + i
 
 
                 Case 19
@@ -269,11 +271,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 276 + i
                     LineShape25.Y2 = 266 + i
                     LineShape19.Y1 = 276 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 490 + i)
                     LineShape18.Y2 = 490 + i
                     LineShape34.Y1 = 501 + i
                     LineShape20.Y2 = 490 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 18
 
@@ -284,11 +288,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 286 + i
                     LineShape25.Y2 = 276 + i
                     LineShape19.Y1 = 286 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 490 + i)
                     LineShape18.Y2 = 490 + i
                     LineShape34.Y1 = 501 + i
                     LineShape20.Y2 = 490 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 17
 
@@ -299,11 +305,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 286 + i
                     LineShape25.Y2 = 276 + i
                     LineShape19.Y1 = 286 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 480 + i)
                     LineShape18.Y2 = 480 + i
                     LineShape34.Y1 = 491 + i
                     LineShape20.Y2 = 480 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 16
 
@@ -314,11 +322,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 296 + i
                     LineShape25.Y2 = 286 + i
                     LineShape19.Y1 = 296 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 480 + i)
                     LineShape18.Y2 = 480 + i
                     LineShape34.Y1 = 491 + i
                     LineShape20.Y2 = 480 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 15
 
@@ -329,11 +339,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 296 + i
                     LineShape25.Y2 = 286 + i
                     LineShape19.Y1 = 296 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 470 + i)
                     LineShape18.Y2 = 470 + i
                     LineShape34.Y1 = 481 + i
                     LineShape20.Y2 = 470 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 14
 
@@ -344,11 +356,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 306 + i
                     LineShape25.Y2 = 296 + i
                     LineShape19.Y1 = 306 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 470 + i)
                     LineShape18.Y2 = 470 + i
                     LineShape34.Y1 = 481 + i
                     LineShape20.Y2 = 470 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 13
 
@@ -359,11 +373,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 306 + i
                     LineShape25.Y2 = 296 + i
                     LineShape19.Y1 = 306 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 460 + i)
                     LineShape18.Y2 = 460 + i
                     LineShape34.Y1 = 471 + i
                     LineShape20.Y2 = 460 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 12
 
@@ -374,11 +390,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 316 + i
                     LineShape25.Y2 = 306 + i
                     LineShape19.Y1 = 316 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 460 + i)
                     LineShape18.Y2 = 460 + i
                     LineShape34.Y1 = 471 + i
                     LineShape20.Y2 = 460 + i
+                    LineShape20.Y1 = 393 + i
 
                 Case 11
 
@@ -389,11 +407,13 @@ Partial Public Class form1
                     LineShape17.Y1 = 316 + i
                     LineShape25.Y2 = 306 + i
                     LineShape19.Y1 = 316 + i
+                    LineShape19.Y2 = 383 + i
 
                     RectangleShape7.Location = New Point(338, 450 + i)
                     LineShape18.Y2 = 450 + i
                     LineShape34.Y1 = 461 + i
                     LineShape20.Y2 = 450 + i
+                    LineShape20.Y1 = 393 + i
 
                 ' Same catch-all as on the port side: any value above -1 not listed above gets the
                 ' narrowest layout.

@@ -237,6 +237,15 @@ Partial Public Class form1
             LineShape18.Visible = True
             LineShape20.Visible = True
 
+            ' Clears the PS-side extras and the TextBox5 input, which may still be visible from an
+            ' earlier PS selection.
+            LineShape34.Visible = False
+            LineShape38.Visible = False
+            LineShape39.Visible = False
+            TextBox5.Visible = False
+            Label18.Visible = False
+            Label19.Visible = False
+
         ElseIf Obstr_PS.Checked Then
             'Show both doors
             RectangleShape7.Visible = True
@@ -270,6 +279,14 @@ Partial Public Class form1
             RectangleShape7.Visible = True
             LineShape18.Visible = True
             LineShape20.Visible = True
+
+            ' With no obstruction side, neither side's extras stay visible.
+            LineShape25.Visible = False
+            LineShape31.Visible = False
+            LineShape32.Visible = False
+            LineShape34.Visible = False
+            LineShape38.Visible = False
+            LineShape39.Visible = False
         End If
     End Sub
     ''' <summary>

@@ -654,8 +654,8 @@ Partial Public Class form1
 
                 Case 1
 
-                    LineShape26.Y2 = 389 - AlphaPercent
-                    LineShape35.Y1 = 386 - AlphaPercent
+                    LineShape26.Y2 = 386 - AlphaPercent
+                    LineShape35.Y1 = 389 - AlphaPercent
 
 
                 Case 2

@@ -152,7 +152,7 @@ Partial Public Class form1
 
                 Case 3
                     LineShape26.Y2 = 370 + Feather
-                    LineShape35.Y1 = 398 + Feather
+                    LineShape35.Y1 = 397 + Feather
 
                 Case 4
                     LineShape26.Y2 = 370 + Feather
@@ -266,8 +266,7 @@ Partial Public Class form1
         Feather_and_Obstr_on_PS()
 
 
-        ' Here only counts 1 to 16 have cases, so with more streamers this button leaves the lines
-        ' at their previous positions.
+        ' Same count table as Feather_SB_Click, counts 1 to 20.
         a = Convert.ToInt32(Streamer_No.Value)
 
         If Feather_SB.Checked = True Then
@@ -284,7 +283,7 @@ Partial Public Class form1
 
                 Case 3
                     LineShape26.Y2 = 370 - Feather
-                    LineShape35.Y1 = 398 - Feather
+                    LineShape35.Y1 = 397 - Feather
 
                 Case 4
                     LineShape26.Y2 = 370 - Feather
@@ -338,6 +337,22 @@ Partial Public Class form1
                     LineShape26.Y2 = 310 - Feather
                     LineShape35.Y1 = 466 - Feather
 
+                Case 17
+                    LineShape26.Y2 = 300 - Feather
+                    LineShape35.Y1 = 466 - Feather
+
+                Case 18
+                    LineShape26.Y2 = 300 - Feather
+                    LineShape35.Y1 = 476 - Feather
+
+                Case 19
+                    LineShape26.Y2 = 290 - Feather
+                    LineShape35.Y1 = 476 - Feather
+
+                Case 20
+                    LineShape26.Y2 = 290 - Feather
+                    LineShape35.Y1 = 486 - Feather
+
             End Select
 
         ElseIf Feather_PS.Checked = True Then
@@ -354,7 +369,7 @@ Partial Public Class form1
 
                 Case 3
                     LineShape26.Y2 = 370 + Feather
-                    LineShape35.Y1 = 398 + Feather
+                    LineShape35.Y1 = 397 + Feather
 
                 Case 4
                     LineShape26.Y2 = 370 + Feather
@@ -407,6 +422,22 @@ Partial Public Class form1
                 Case 16
                     LineShape26.Y2 = 310 + Feather
                     LineShape35.Y1 = 466 + Feather
+
+                Case 17
+                    LineShape26.Y2 = 300 + Feather
+                    LineShape35.Y1 = 466 + Feather
+
+                Case 18
+                    LineShape26.Y2 = 300 + Feather
+                    LineShape35.Y1 = 476 + Feather
+
+                Case 19
+                    LineShape26.Y2 = 290 + Feather
+                    LineShape35.Y1 = 476 + Feather
+
+                Case 20
+                    LineShape26.Y2 = 290 + Feather
+                    LineShape35.Y1 = 486 + Feather
 
             End Select
 
@@ -732,7 +763,7 @@ Partial Public Class form1
         Dim HowFast As Integer = 1
 
         ' Animate the label label. 
-        If Label22.Left = Me.ClientSize.Width - 50 Then
+        If Label22.Left >= Me.ClientSize.Width - 50 Then
             ' Restarting at -30 lets the banner slide in from beyond the left edge, and the Y of
             ' 120 keeps it on its own row.
             Label22.Location = New Drawing.Point(-30, 120)
@@ -746,7 +777,7 @@ Partial Public Class form1
         Dim HowFast As Integer = 1
 
         ' Animate the label label. 
-        If Label23.Left = Me.ClientSize.Width - 50 Then
+        If Label23.Left >= Me.ClientSize.Width - 50 Then
             ' Row 635 must match the one used in Label23_Click.
             Label23.Location = New Drawing.Point(-30, 635)
 

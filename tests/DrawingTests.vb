@@ -87,6 +87,11 @@ Public Class DrawingTests
         Assert.True(form.NumericUpDown1.Visible And form.TextBox7.Visible And form.TextBox9.Visible And form.TextBox10.Visible)
         Assert.False(form.CPA_ValueBox_SB.Visible Or form.TextBox2.Visible)
         Assert.True(form.Label52.Visible And form.Label53.Visible)
+
+        ' A new count above sixteen is drawn when the port button is clicked again.
+        form.Streamer_No.Value = 18
+        form.Feather_PS.PerformClick()
+        Assert.Equal({332, 508}, {form.LineShape26.Y2, form.LineShape35.Y1})
     End Sub
 
     <Fact>
@@ -122,6 +127,12 @@ Public Class DrawingTests
             Assert.Equal(sides.Item3, form.RectangleShape5.Location.Y)
             Assert.Equal(sides.Item3 + 134, form.RectangleShape7.Location.Y)
         Next
+
+        ' Above ten streamers the tow ropes' inner ends still move with the doors.
+        form.Streamer_No.Value = 12
+        form.Obstr_SB.PerformClick()
+        form.Feather_PS.PerformClick()
+        Assert.Equal({310, 387, 397}, {form.RectangleShape5.Location.Y, form.LineShape19.Y2, form.LineShape20.Y1})
     End Sub
 
     <Fact>
