@@ -5,7 +5,7 @@ Partial Public Class form1
     ''' Feather offset in pixels from the last Barovane_Move call. Every shape position is rebuilt
     ''' from fixed base coordinates plus or minus this value, so the offset never accumulates.
     ''' </summary>
-    Public i As Double
+    Public Head_Shift As Double
 
     Friend WithEvents RectangleShape5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents RectangleShape7 As Microsoft.VisualBasic.PowerPacks.RectangleShape
@@ -27,13 +27,14 @@ Partial Public Class form1
     ''' </summary>
     Public Sub Barovane_Move()
 
-        ' For example, FeatherValue 10 gives i = 4, so shapes move 4 px. FeatherValue 3 gives i =
-        ' 1.2. The Double result is converted to Integer when assigned to a Point or a Y property,
-        ' so 266 - 1.2 lands on 265.
-        i = Convert.ToDouble(FeatherValue.Value) * 0.4
+        ' For example, FeatherValue 10 gives Head_Shift = 4, so shapes move 4 px. FeatherValue 3
+        ' gives Head_Shift = 1.2. The Double result is converted to Integer when assigned to a Point
+        ' or a Y property, so 266 - 1.2 lands on 265.
+        Head_Shift = Convert.ToDouble(FeatherValue.Value) * 0.4
 
-        ' The starboard branch subtracts i, moving shapes up to smaller Y. The port branch below
-        ' is the same table with +i. Any base number changed here must be changed there too.
+        ' The starboard branch subtracts Head_Shift, moving shapes up to smaller Y. The port branch
+        ' below is the same table with +Head_Shift. Any base number changed here must be changed
+        ' there too.
         If Obstr_SB.Checked = True Then
 
             ' The top rectangle sits at Y 316 for counts up to 10 and moves 10 px up at each odd
@@ -51,156 +52,156 @@ Partial Public Class form1
                     ' LineShape25.Y2 equals the top rectangle's Y. LineShape17.Y1 and
                     ' LineShape19.Y1 equal that Y + 10. Change all four together or the lines
                     ' detach from the rectangle.
-                    RectangleShape5.Location = New Point(338, 266 - i)
-                    LineShape17.Y1 = 276 - i
-                    LineShape25.Y2 = 266 - i
-                    LineShape19.Y1 = 276 - i
+                    RectangleShape5.Location = New Point(338, 266 - Head_Shift)
+                    LineShape17.Y1 = 276 - Head_Shift
+                    LineShape25.Y2 = 266 - Head_Shift
+                    LineShape19.Y1 = 276 - Head_Shift
                     ' LineShape19.Y2 (383) and LineShape20.Y1 (393) are the same for every count;
                     ' only the feather offset moves them. The other ends of these lines are never
                     ' set here and keep their earlier values.
-                    LineShape19.Y2 = 383 - i
+                    LineShape19.Y2 = 383 - Head_Shift
                     ' LineShape18.Y2 and LineShape20.Y2 equal the bottom rectangle's Y, and
                     ' LineShape34.Y1 is that Y + 11. Keep them in step when the base value
                     ' changes.
-                    RectangleShape7.Location = New Point(338, 500 - i)
-                    LineShape18.Y2 = 500 - i
-                    LineShape34.Y1 = 511 - i
-                    LineShape20.Y2 = 500 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 500 - Head_Shift)
+                    LineShape18.Y2 = 500 - Head_Shift
+                    LineShape34.Y1 = 511 - Head_Shift
+                    LineShape20.Y2 = 500 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 19
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
-                    RectangleShape5.Location = New Point(338, 266 - i)
-                    LineShape17.Y1 = 276 - i
-                    LineShape25.Y2 = 266 - i
-                    LineShape19.Y1 = 276 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 490 - i)
-                    LineShape18.Y2 = 490 - i
-                    LineShape34.Y1 = 501 - i
-                    LineShape20.Y2 = 490 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 266 - Head_Shift)
+                    LineShape17.Y1 = 276 - Head_Shift
+                    LineShape25.Y2 = 266 - Head_Shift
+                    LineShape19.Y1 = 276 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 490 - Head_Shift)
+                    LineShape18.Y2 = 490 - Head_Shift
+                    LineShape34.Y1 = 501 - Head_Shift
+                    LineShape20.Y2 = 490 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 18
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
-                    RectangleShape5.Location = New Point(338, 276 - i)
-                    LineShape17.Y1 = 286 - i
-                    LineShape25.Y2 = 276 - i
-                    LineShape19.Y1 = 286 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 490 - i)
-                    LineShape18.Y2 = 490 - i
-                    LineShape34.Y1 = 501 - i
-                    LineShape20.Y2 = 490 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 276 - Head_Shift)
+                    LineShape17.Y1 = 286 - Head_Shift
+                    LineShape25.Y2 = 276 - Head_Shift
+                    LineShape19.Y1 = 286 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 490 - Head_Shift)
+                    LineShape18.Y2 = 490 - Head_Shift
+                    LineShape34.Y1 = 501 - Head_Shift
+                    LineShape20.Y2 = 490 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 17
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 276 - i)
-                    LineShape17.Y1 = 286 - i
-                    LineShape25.Y2 = 276 - i
-                    LineShape19.Y1 = 286 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 480 - i)
+                    RectangleShape5.Location = New Point(338, 276 - Head_Shift)
+                    LineShape17.Y1 = 286 - Head_Shift
+                    LineShape25.Y2 = 276 - Head_Shift
+                    LineShape19.Y1 = 286 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 480 - Head_Shift)
 
-                    LineShape18.Y2 = 480 - i
-                    LineShape34.Y1 = 491 - i
-                    LineShape20.Y2 = 480 - i
-                    LineShape20.Y1 = 393 - i
+                    LineShape18.Y2 = 480 - Head_Shift
+                    LineShape34.Y1 = 491 - Head_Shift
+                    LineShape20.Y2 = 480 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 16
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 286 - i)
-                    LineShape17.Y1 = 296 - i
-                    LineShape25.Y2 = 286 - i
-                    LineShape19.Y1 = 296 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 480 - i)
-                    LineShape18.Y2 = 480 - i
-                    LineShape34.Y1 = 491 - i
-                    LineShape20.Y2 = 480 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 286 - Head_Shift)
+                    LineShape17.Y1 = 296 - Head_Shift
+                    LineShape25.Y2 = 286 - Head_Shift
+                    LineShape19.Y1 = 296 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 480 - Head_Shift)
+                    LineShape18.Y2 = 480 - Head_Shift
+                    LineShape34.Y1 = 491 - Head_Shift
+                    LineShape20.Y2 = 480 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 15
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 286 - i)
-                    LineShape17.Y1 = 296 - i
-                    LineShape25.Y2 = 286 - i
-                    LineShape19.Y1 = 296 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 470 - i)
-                    LineShape18.Y2 = 470 - i
-                    LineShape34.Y1 = 481 - i
-                    LineShape20.Y2 = 470 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 286 - Head_Shift)
+                    LineShape17.Y1 = 296 - Head_Shift
+                    LineShape25.Y2 = 286 - Head_Shift
+                    LineShape19.Y1 = 296 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 470 - Head_Shift)
+                    LineShape18.Y2 = 470 - Head_Shift
+                    LineShape34.Y1 = 481 - Head_Shift
+                    LineShape20.Y2 = 470 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 14
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 296 - i)
-                    LineShape17.Y1 = 306 - i
-                    LineShape25.Y2 = 296 - i
-                    LineShape19.Y1 = 306 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 470 - i)
-                    LineShape18.Y2 = 470 - i
-                    LineShape34.Y1 = 481 - i
-                    LineShape20.Y2 = 470 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 296 - Head_Shift)
+                    LineShape17.Y1 = 306 - Head_Shift
+                    LineShape25.Y2 = 296 - Head_Shift
+                    LineShape19.Y1 = 306 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 470 - Head_Shift)
+                    LineShape18.Y2 = 470 - Head_Shift
+                    LineShape34.Y1 = 481 - Head_Shift
+                    LineShape20.Y2 = 470 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 13
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 296 - i)
-                    LineShape17.Y1 = 306 - i
-                    LineShape25.Y2 = 296 - i
-                    LineShape19.Y1 = 306 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 460 - i)
-                    LineShape18.Y2 = 460 - i
-                    LineShape34.Y1 = 471 - i
-                    LineShape20.Y2 = 460 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 296 - Head_Shift)
+                    LineShape17.Y1 = 306 - Head_Shift
+                    LineShape25.Y2 = 296 - Head_Shift
+                    LineShape19.Y1 = 306 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 460 - Head_Shift)
+                    LineShape18.Y2 = 460 - Head_Shift
+                    LineShape34.Y1 = 471 - Head_Shift
+                    LineShape20.Y2 = 460 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 12
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 306 - i)
-                    LineShape17.Y1 = 316 - i
-                    LineShape25.Y2 = 306 - i
-                    LineShape19.Y1 = 316 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 460 - i)
-                    LineShape18.Y2 = 460 - i
-                    LineShape34.Y1 = 471 - i
-                    LineShape20.Y2 = 460 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 306 - Head_Shift)
+                    LineShape17.Y1 = 316 - Head_Shift
+                    LineShape25.Y2 = 306 - Head_Shift
+                    LineShape19.Y1 = 316 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 460 - Head_Shift)
+                    LineShape18.Y2 = 460 - Head_Shift
+                    LineShape34.Y1 = 471 - Head_Shift
+                    LineShape20.Y2 = 460 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 Case 11
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 306 - i)
-                    LineShape17.Y1 = 316 - i
-                    LineShape25.Y2 = 306 - i
-                    LineShape19.Y1 = 316 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 450 - i)
-                    LineShape18.Y2 = 450 - i
-                    LineShape34.Y1 = 461 - i
-                    LineShape20.Y2 = 450 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 306 - Head_Shift)
+                    LineShape17.Y1 = 316 - Head_Shift
+                    LineShape25.Y2 = 306 - Head_Shift
+                    LineShape19.Y1 = 316 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 450 - Head_Shift)
+                    LineShape18.Y2 = 450 - Head_Shift
+                    LineShape34.Y1 = 461 - Head_Shift
+                    LineShape20.Y2 = 450 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
                 ' This catches every value greater than -1 that no case above matched: 0 to 10,
                 ' counts above 20, and fractional values such as 12.5. A value of -1 or below
                 ' matches no case, and the shapes stay as last drawn.
                 Case Is > -1
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 316 - i)
-                    LineShape17.Y1 = 326 - i
-                    LineShape25.Y2 = 316 - i
-                    LineShape19.Y1 = 326 - i
-                    LineShape19.Y2 = 383 - i
-                    RectangleShape7.Location = New Point(338, 450 - i)
-                    LineShape18.Y2 = 450 - i
-                    LineShape34.Y1 = 461 - i
-                    LineShape20.Y2 = 450 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape5.Location = New Point(338, 316 - Head_Shift)
+                    LineShape17.Y1 = 326 - Head_Shift
+                    LineShape25.Y2 = 316 - Head_Shift
+                    LineShape19.Y1 = 326 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
+                    RectangleShape7.Location = New Point(338, 450 - Head_Shift)
+                    LineShape18.Y2 = 450 - Head_Shift
+                    LineShape34.Y1 = 461 - Head_Shift
+                    LineShape20.Y2 = 450 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
             End Select
 
         End If
@@ -209,153 +210,154 @@ Partial Public Class form1
         ' second and its positions would override the starboard ones.
         If Obstr_PS.Checked = True Then
 
-            ' This is the same count table as the starboard branch, with +i moving shapes down.
+            ' This is the same count table as the starboard branch, with +Head_Shift moving shapes
+            ' down.
             Select Case Streamer_No.Value
                 Case 20
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
-                    RectangleShape5.Location = New Point(338, 266 + i)
-                    LineShape17.Y1 = 276 + i
-                    LineShape25.Y2 = 266 + i
-                    LineShape19.Y1 = 276 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 500 + i)
-                    LineShape18.Y2 = 500 + i
-                    LineShape34.Y1 = 511 + i
-                    LineShape20.Y2 = 500 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 266 + Head_Shift)
+                    LineShape17.Y1 = 276 + Head_Shift
+                    LineShape25.Y2 = 266 + Head_Shift
+                    LineShape19.Y1 = 276 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 500 + Head_Shift)
+                    LineShape18.Y2 = 500 + Head_Shift
+                    LineShape34.Y1 = 511 + Head_Shift
+                    LineShape20.Y2 = 500 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 19
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
-                    RectangleShape5.Location = New Point(338, 266 + i)
-                    LineShape17.Y1 = 276 + i
-                    LineShape25.Y2 = 266 + i
-                    LineShape19.Y1 = 276 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 490 + i)
-                    LineShape18.Y2 = 490 + i
-                    LineShape34.Y1 = 501 + i
-                    LineShape20.Y2 = 490 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 266 + Head_Shift)
+                    LineShape17.Y1 = 276 + Head_Shift
+                    LineShape25.Y2 = 266 + Head_Shift
+                    LineShape19.Y1 = 276 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 490 + Head_Shift)
+                    LineShape18.Y2 = 490 + Head_Shift
+                    LineShape34.Y1 = 501 + Head_Shift
+                    LineShape20.Y2 = 490 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 18
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
-                    RectangleShape5.Location = New Point(338, 276 + i)
-                    LineShape17.Y1 = 286 + i
-                    LineShape25.Y2 = 276 + i
-                    LineShape19.Y1 = 286 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 490 + i)
-                    LineShape18.Y2 = 490 + i
-                    LineShape34.Y1 = 501 + i
-                    LineShape20.Y2 = 490 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 276 + Head_Shift)
+                    LineShape17.Y1 = 286 + Head_Shift
+                    LineShape25.Y2 = 276 + Head_Shift
+                    LineShape19.Y1 = 286 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 490 + Head_Shift)
+                    LineShape18.Y2 = 490 + Head_Shift
+                    LineShape34.Y1 = 501 + Head_Shift
+                    LineShape20.Y2 = 490 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 17
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 276 + i)
-                    LineShape17.Y1 = 286 + i
-                    LineShape25.Y2 = 276 + i
-                    LineShape19.Y1 = 286 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 480 + i)
-                    LineShape18.Y2 = 480 + i
-                    LineShape34.Y1 = 491 + i
-                    LineShape20.Y2 = 480 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 276 + Head_Shift)
+                    LineShape17.Y1 = 286 + Head_Shift
+                    LineShape25.Y2 = 276 + Head_Shift
+                    LineShape19.Y1 = 286 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 480 + Head_Shift)
+                    LineShape18.Y2 = 480 + Head_Shift
+                    LineShape34.Y1 = 491 + Head_Shift
+                    LineShape20.Y2 = 480 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 16
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 286 + i)
-                    LineShape17.Y1 = 296 + i
-                    LineShape25.Y2 = 286 + i
-                    LineShape19.Y1 = 296 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 480 + i)
-                    LineShape18.Y2 = 480 + i
-                    LineShape34.Y1 = 491 + i
-                    LineShape20.Y2 = 480 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 286 + Head_Shift)
+                    LineShape17.Y1 = 296 + Head_Shift
+                    LineShape25.Y2 = 286 + Head_Shift
+                    LineShape19.Y1 = 296 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 480 + Head_Shift)
+                    LineShape18.Y2 = 480 + Head_Shift
+                    LineShape34.Y1 = 491 + Head_Shift
+                    LineShape20.Y2 = 480 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 15
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 286 + i)
-                    LineShape17.Y1 = 296 + i
-                    LineShape25.Y2 = 286 + i
-                    LineShape19.Y1 = 296 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 470 + i)
-                    LineShape18.Y2 = 470 + i
-                    LineShape34.Y1 = 481 + i
-                    LineShape20.Y2 = 470 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 286 + Head_Shift)
+                    LineShape17.Y1 = 296 + Head_Shift
+                    LineShape25.Y2 = 286 + Head_Shift
+                    LineShape19.Y1 = 296 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 470 + Head_Shift)
+                    LineShape18.Y2 = 470 + Head_Shift
+                    LineShape34.Y1 = 481 + Head_Shift
+                    LineShape20.Y2 = 470 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 14
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 296 + i)
-                    LineShape17.Y1 = 306 + i
-                    LineShape25.Y2 = 296 + i
-                    LineShape19.Y1 = 306 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 470 + i)
-                    LineShape18.Y2 = 470 + i
-                    LineShape34.Y1 = 481 + i
-                    LineShape20.Y2 = 470 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 296 + Head_Shift)
+                    LineShape17.Y1 = 306 + Head_Shift
+                    LineShape25.Y2 = 296 + Head_Shift
+                    LineShape19.Y1 = 306 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 470 + Head_Shift)
+                    LineShape18.Y2 = 470 + Head_Shift
+                    LineShape34.Y1 = 481 + Head_Shift
+                    LineShape20.Y2 = 470 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 13
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 296 + i)
-                    LineShape17.Y1 = 306 + i
-                    LineShape25.Y2 = 296 + i
-                    LineShape19.Y1 = 306 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 460 + i)
-                    LineShape18.Y2 = 460 + i
-                    LineShape34.Y1 = 471 + i
-                    LineShape20.Y2 = 460 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 296 + Head_Shift)
+                    LineShape17.Y1 = 306 + Head_Shift
+                    LineShape25.Y2 = 296 + Head_Shift
+                    LineShape19.Y1 = 306 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 460 + Head_Shift)
+                    LineShape18.Y2 = 460 + Head_Shift
+                    LineShape34.Y1 = 471 + Head_Shift
+                    LineShape20.Y2 = 460 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 12
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 306 + i)
-                    LineShape17.Y1 = 316 + i
-                    LineShape25.Y2 = 306 + i
-                    LineShape19.Y1 = 316 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 460 + i)
-                    LineShape18.Y2 = 460 + i
-                    LineShape34.Y1 = 471 + i
-                    LineShape20.Y2 = 460 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 306 + Head_Shift)
+                    LineShape17.Y1 = 316 + Head_Shift
+                    LineShape25.Y2 = 306 + Head_Shift
+                    LineShape19.Y1 = 316 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 460 + Head_Shift)
+                    LineShape18.Y2 = 460 + Head_Shift
+                    LineShape34.Y1 = 471 + Head_Shift
+                    LineShape20.Y2 = 460 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 Case 11
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 306 + i)
-                    LineShape17.Y1 = 316 + i
-                    LineShape25.Y2 = 306 + i
-                    LineShape19.Y1 = 316 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 450 + i)
-                    LineShape18.Y2 = 450 + i
-                    LineShape34.Y1 = 461 + i
-                    LineShape20.Y2 = 450 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 306 + Head_Shift)
+                    LineShape17.Y1 = 316 + Head_Shift
+                    LineShape25.Y2 = 306 + Head_Shift
+                    LineShape19.Y1 = 316 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 450 + Head_Shift)
+                    LineShape18.Y2 = 450 + Head_Shift
+                    LineShape34.Y1 = 461 + Head_Shift
+                    LineShape20.Y2 = 450 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
                 ' This is the same catch-all as the starboard branch. Values of -1 or below leave
                 ' the shapes unchanged.
                 Case Is > -1
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
-                    RectangleShape5.Location = New Point(338, 316 + i)
-                    LineShape17.Y1 = 326 + i
-                    LineShape25.Y2 = 316 + i
-                    LineShape19.Y1 = 326 + i
-                    LineShape19.Y2 = 383 + i
-                    RectangleShape7.Location = New Point(338, 450 + i)
-                    LineShape18.Y2 = 450 + i
-                    LineShape34.Y1 = 461 + i
-                    LineShape20.Y2 = 450 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape5.Location = New Point(338, 316 + Head_Shift)
+                    LineShape17.Y1 = 326 + Head_Shift
+                    LineShape25.Y2 = 316 + Head_Shift
+                    LineShape19.Y1 = 326 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
+                    RectangleShape7.Location = New Point(338, 450 + Head_Shift)
+                    LineShape18.Y2 = 450 + Head_Shift
+                    LineShape34.Y1 = 461 + Head_Shift
+                    LineShape20.Y2 = 450 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
             End Select
 

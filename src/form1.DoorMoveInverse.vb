@@ -9,13 +9,13 @@ Partial Public Class form1
     ''' </summary>
     Public Sub Barovane_Move_Inverse()
 
-        ' Scales FeatherValue by 0.4 to get a pixel offset. For example, a value of 25 gives i =
-        ' 10. Decimal times Double yields a Double, so i can be fractional.
-        i = FeatherValue.Value * 0.4
+        ' Scales FeatherValue by 0.4 to get a pixel offset. For example, a value of 25 gives
+        ' Head_Shift = 10. Decimal times Double yields a Double, so Head_Shift can be fractional.
+        Head_Shift = FeatherValue.Value * 0.4
 
 
-        ' On the port side i is subtracted, which moves the shapes up the form toward smaller Y.
-        ' The starboard block below mirrors this by adding i.
+        ' On the port side Head_Shift is subtracted, which moves the shapes up the form toward
+        ' smaller Y. The starboard block below mirrors this by adding Head_Shift.
         If Obstr_PS.Checked = True Then
 
 
@@ -36,24 +36,24 @@ Partial Public Class form1
 
                     ' Point takes Integer coordinates, so a fractional result is rounded to the
                     ' nearest whole pixel, with halves going to the even neighbour. For example,
-                    ' with i = 10 this puts the marker at 256.
-                    RectangleShape5.Location = New Point(338, 266 - i)
+                    ' with Head_Shift = 10 this puts the marker at 256.
+                    RectangleShape5.Location = New Point(338, 266 - Head_Shift)
                     ' Guide-line ends keep fixed offsets from their marker. LineShape17 and
                     ' LineShape19 start 10 px below the top marker, and LineShape25 ends on it.
                     ' Change them together with the marker position.
-                    LineShape17.Y1 = 276 - i
-                    LineShape25.Y2 = 266 - i
-                    LineShape19.Y1 = 276 - i
-                    ' The inner ends at 383 and 393 also shift by i, so the whole spread moves
-                    ' instead of stretching.
-                    LineShape19.Y2 = 383 - i
+                    LineShape17.Y1 = 276 - Head_Shift
+                    LineShape25.Y2 = 266 - Head_Shift
+                    LineShape19.Y1 = 276 - Head_Shift
+                    ' The inner ends at 383 and 393 also shift by Head_Shift, so the whole spread
+                    ' moves instead of stretching.
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 500 - i)
-                    LineShape18.Y2 = 500 - i
+                    RectangleShape7.Location = New Point(338, 500 - Head_Shift)
+                    LineShape18.Y2 = 500 - Head_Shift
                     ' LineShape34 starts 11 px below the bottom marker, not 10 as on the top side.
-                    LineShape34.Y1 = 511 - i
-                    LineShape20.Y2 = 500 - i
-                    LineShape20.Y1 = 393 - i
+                    LineShape34.Y1 = 511 - Head_Shift
+                    LineShape20.Y2 = 500 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
 
                 Case 19
@@ -61,153 +61,153 @@ Partial Public Class form1
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
 
-                    RectangleShape5.Location = New Point(338, 266 - i)
-                    LineShape17.Y1 = 276 - i
-                    LineShape25.Y2 = 266 - i
-                    LineShape19.Y1 = 276 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 266 - Head_Shift)
+                    LineShape17.Y1 = 276 - Head_Shift
+                    LineShape25.Y2 = 266 - Head_Shift
+                    LineShape19.Y1 = 276 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 490 - i)
-                    LineShape18.Y2 = 490 - i
-                    LineShape34.Y1 = 501 - i
-                    LineShape20.Y2 = 490 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 490 - Head_Shift)
+                    LineShape18.Y2 = 490 - Head_Shift
+                    LineShape34.Y1 = 501 - Head_Shift
+                    LineShape20.Y2 = 490 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 18
 
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
 
-                    RectangleShape5.Location = New Point(338, 276 - i)
-                    LineShape17.Y1 = 286 - i
-                    LineShape25.Y2 = 276 - i
-                    LineShape19.Y1 = 286 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 276 - Head_Shift)
+                    LineShape17.Y1 = 286 - Head_Shift
+                    LineShape25.Y2 = 276 - Head_Shift
+                    LineShape19.Y1 = 286 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 490 - i)
-                    LineShape18.Y2 = 490 - i
-                    LineShape34.Y1 = 501 - i
-                    LineShape20.Y2 = 490 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 490 - Head_Shift)
+                    LineShape18.Y2 = 490 - Head_Shift
+                    LineShape34.Y1 = 501 - Head_Shift
+                    LineShape20.Y2 = 490 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 17
 
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 276 - i)
-                    LineShape17.Y1 = 286 - i
-                    LineShape25.Y2 = 276 - i
-                    LineShape19.Y1 = 286 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 276 - Head_Shift)
+                    LineShape17.Y1 = 286 - Head_Shift
+                    LineShape25.Y2 = 276 - Head_Shift
+                    LineShape19.Y1 = 286 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 480 - i)
-                    LineShape18.Y2 = 480 - i
-                    LineShape34.Y1 = 491 - i
-                    LineShape20.Y2 = 480 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 480 - Head_Shift)
+                    LineShape18.Y2 = 480 - Head_Shift
+                    LineShape34.Y1 = 491 - Head_Shift
+                    LineShape20.Y2 = 480 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 16
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 286 - i)
-                    LineShape17.Y1 = 296 - i
-                    LineShape25.Y2 = 286 - i
-                    LineShape19.Y1 = 296 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 286 - Head_Shift)
+                    LineShape17.Y1 = 296 - Head_Shift
+                    LineShape25.Y2 = 286 - Head_Shift
+                    LineShape19.Y1 = 296 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 480 - i)
-                    LineShape18.Y2 = 480 - i
-                    LineShape34.Y1 = 491 - i
-                    LineShape20.Y2 = 480 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 480 - Head_Shift)
+                    LineShape18.Y2 = 480 - Head_Shift
+                    LineShape34.Y1 = 491 - Head_Shift
+                    LineShape20.Y2 = 480 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 15
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 286 - i)
-                    LineShape17.Y1 = 296 - i
-                    LineShape25.Y2 = 286 - i
-                    LineShape19.Y1 = 296 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 286 - Head_Shift)
+                    LineShape17.Y1 = 296 - Head_Shift
+                    LineShape25.Y2 = 286 - Head_Shift
+                    LineShape19.Y1 = 296 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 470 - i)
-                    LineShape18.Y2 = 470 - i
-                    LineShape34.Y1 = 481 - i
-                    LineShape20.Y2 = 470 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 470 - Head_Shift)
+                    LineShape18.Y2 = 470 - Head_Shift
+                    LineShape34.Y1 = 481 - Head_Shift
+                    LineShape20.Y2 = 470 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 14
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 296 - i)
-                    LineShape17.Y1 = 306 - i
-                    LineShape25.Y2 = 296 - i
-                    LineShape19.Y1 = 306 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 296 - Head_Shift)
+                    LineShape17.Y1 = 306 - Head_Shift
+                    LineShape25.Y2 = 296 - Head_Shift
+                    LineShape19.Y1 = 306 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 470 - i)
-                    LineShape18.Y2 = 470 - i
-                    LineShape34.Y1 = 481 - i
-                    LineShape20.Y2 = 470 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 470 - Head_Shift)
+                    LineShape18.Y2 = 470 - Head_Shift
+                    LineShape34.Y1 = 481 - Head_Shift
+                    LineShape20.Y2 = 470 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 13
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 296 - i)
-                    LineShape17.Y1 = 306 - i
-                    LineShape25.Y2 = 296 - i
-                    LineShape19.Y1 = 306 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 296 - Head_Shift)
+                    LineShape17.Y1 = 306 - Head_Shift
+                    LineShape25.Y2 = 296 - Head_Shift
+                    LineShape19.Y1 = 306 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 460 - i)
-                    LineShape18.Y2 = 460 - i
-                    LineShape34.Y1 = 471 - i
-                    LineShape20.Y2 = 460 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 460 - Head_Shift)
+                    LineShape18.Y2 = 460 - Head_Shift
+                    LineShape34.Y1 = 471 - Head_Shift
+                    LineShape20.Y2 = 460 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 12
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 306 - i)
-                    LineShape17.Y1 = 316 - i
-                    LineShape25.Y2 = 306 - i
-                    LineShape19.Y1 = 316 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 306 - Head_Shift)
+                    LineShape17.Y1 = 316 - Head_Shift
+                    LineShape25.Y2 = 306 - Head_Shift
+                    LineShape19.Y1 = 316 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 460 - i)
-                    LineShape18.Y2 = 460 - i
-                    LineShape34.Y1 = 471 - i
-                    LineShape20.Y2 = 460 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 460 - Head_Shift)
+                    LineShape18.Y2 = 460 - Head_Shift
+                    LineShape34.Y1 = 471 - Head_Shift
+                    LineShape20.Y2 = 460 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 Case 11
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 306 - i)
-                    LineShape17.Y1 = 316 - i
-                    LineShape25.Y2 = 306 - i
-                    LineShape19.Y1 = 316 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 306 - Head_Shift)
+                    LineShape17.Y1 = 316 - Head_Shift
+                    LineShape25.Y2 = 306 - Head_Shift
+                    LineShape19.Y1 = 316 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 450 - i)
-                    LineShape18.Y2 = 450 - i
-                    LineShape34.Y1 = 461 - i
-                    LineShape20.Y2 = 450 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 450 - Head_Shift)
+                    LineShape18.Y2 = 450 - Head_Shift
+                    LineShape34.Y1 = 461 - Head_Shift
+                    LineShape20.Y2 = 450 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
                 ' Catches every value above -1 not listed above. That covers 0 to 10, anything
                 ' above 20, and fractional counts such as 10.5, and all of them get the narrowest
@@ -218,17 +218,17 @@ Partial Public Class form1
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 316 - i)
-                    LineShape17.Y1 = 326 - i
-                    LineShape25.Y2 = 316 - i
-                    LineShape19.Y1 = 326 - i
-                    LineShape19.Y2 = 383 - i
+                    RectangleShape5.Location = New Point(338, 316 - Head_Shift)
+                    LineShape17.Y1 = 326 - Head_Shift
+                    LineShape25.Y2 = 316 - Head_Shift
+                    LineShape19.Y1 = 326 - Head_Shift
+                    LineShape19.Y2 = 383 - Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 450 - i)
-                    LineShape18.Y2 = 450 - i
-                    LineShape34.Y1 = 461 - i
-                    LineShape20.Y2 = 450 - i
-                    LineShape20.Y1 = 393 - i
+                    RectangleShape7.Location = New Point(338, 450 - Head_Shift)
+                    LineShape18.Y2 = 450 - Head_Shift
+                    LineShape34.Y1 = 461 - Head_Shift
+                    LineShape20.Y2 = 450 - Head_Shift
+                    LineShape20.Y1 = 393 - Head_Shift
 
 
             End Select
@@ -236,7 +236,7 @@ Partial Public Class form1
         End If
 
 
-        ' Uses the same tables as the port side, with i added instead of subtracted.
+        ' Uses the same tables as the port side, with Head_Shift added instead of subtracted.
         If Obstr_SB.Checked = True Then
 
 
@@ -247,19 +247,19 @@ Partial Public Class form1
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
 
-                    ' With i = 10 and 20 cables, this puts the top marker at 276 and the bottom
-                    ' marker at 510.
-                    RectangleShape5.Location = New Point(338, 266 + i)
-                    LineShape17.Y1 = 276 + i
-                    LineShape25.Y2 = 266 + i
-                    LineShape19.Y1 = 276 + i
-                    LineShape19.Y2 = 383 + i
+                    ' With Head_Shift = 10 and 20 cables, this puts the top marker at 276 and the
+                    ' bottom marker at 510.
+                    RectangleShape5.Location = New Point(338, 266 + Head_Shift)
+                    LineShape17.Y1 = 276 + Head_Shift
+                    LineShape25.Y2 = 266 + Head_Shift
+                    LineShape19.Y1 = 276 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 500 + i)
-                    LineShape18.Y2 = 500 + i
-                    LineShape34.Y1 = 511 + i
-                    LineShape20.Y2 = 500 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 500 + Head_Shift)
+                    LineShape18.Y2 = 500 + Head_Shift
+                    LineShape34.Y1 = 511 + Head_Shift
+                    LineShape20.Y2 = 500 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
 
                 Case 19
@@ -267,153 +267,153 @@ Partial Public Class form1
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
 
-                    RectangleShape5.Location = New Point(338, 266 + i)
-                    LineShape17.Y1 = 276 + i
-                    LineShape25.Y2 = 266 + i
-                    LineShape19.Y1 = 276 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 266 + Head_Shift)
+                    LineShape17.Y1 = 276 + Head_Shift
+                    LineShape25.Y2 = 266 + Head_Shift
+                    LineShape19.Y1 = 276 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 490 + i)
-                    LineShape18.Y2 = 490 + i
-                    LineShape34.Y1 = 501 + i
-                    LineShape20.Y2 = 490 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 490 + Head_Shift)
+                    LineShape18.Y2 = 490 + Head_Shift
+                    LineShape34.Y1 = 501 + Head_Shift
+                    LineShape20.Y2 = 490 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 18
 
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = True
 
-                    RectangleShape5.Location = New Point(338, 276 + i)
-                    LineShape17.Y1 = 286 + i
-                    LineShape25.Y2 = 276 + i
-                    LineShape19.Y1 = 286 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 276 + Head_Shift)
+                    LineShape17.Y1 = 286 + Head_Shift
+                    LineShape25.Y2 = 276 + Head_Shift
+                    LineShape19.Y1 = 286 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 490 + i)
-                    LineShape18.Y2 = 490 + i
-                    LineShape34.Y1 = 501 + i
-                    LineShape20.Y2 = 490 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 490 + Head_Shift)
+                    LineShape18.Y2 = 490 + Head_Shift
+                    LineShape34.Y1 = 501 + Head_Shift
+                    LineShape20.Y2 = 490 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 17
 
                     RectangleShape9.Visible = True
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 276 + i)
-                    LineShape17.Y1 = 286 + i
-                    LineShape25.Y2 = 276 + i
-                    LineShape19.Y1 = 286 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 276 + Head_Shift)
+                    LineShape17.Y1 = 286 + Head_Shift
+                    LineShape25.Y2 = 276 + Head_Shift
+                    LineShape19.Y1 = 286 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 480 + i)
-                    LineShape18.Y2 = 480 + i
-                    LineShape34.Y1 = 491 + i
-                    LineShape20.Y2 = 480 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 480 + Head_Shift)
+                    LineShape18.Y2 = 480 + Head_Shift
+                    LineShape34.Y1 = 491 + Head_Shift
+                    LineShape20.Y2 = 480 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 16
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 286 + i)
-                    LineShape17.Y1 = 296 + i
-                    LineShape25.Y2 = 286 + i
-                    LineShape19.Y1 = 296 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 286 + Head_Shift)
+                    LineShape17.Y1 = 296 + Head_Shift
+                    LineShape25.Y2 = 286 + Head_Shift
+                    LineShape19.Y1 = 296 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 480 + i)
-                    LineShape18.Y2 = 480 + i
-                    LineShape34.Y1 = 491 + i
-                    LineShape20.Y2 = 480 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 480 + Head_Shift)
+                    LineShape18.Y2 = 480 + Head_Shift
+                    LineShape34.Y1 = 491 + Head_Shift
+                    LineShape20.Y2 = 480 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 15
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 286 + i)
-                    LineShape17.Y1 = 296 + i
-                    LineShape25.Y2 = 286 + i
-                    LineShape19.Y1 = 296 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 286 + Head_Shift)
+                    LineShape17.Y1 = 296 + Head_Shift
+                    LineShape25.Y2 = 286 + Head_Shift
+                    LineShape19.Y1 = 296 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 470 + i)
-                    LineShape18.Y2 = 470 + i
-                    LineShape34.Y1 = 481 + i
-                    LineShape20.Y2 = 470 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 470 + Head_Shift)
+                    LineShape18.Y2 = 470 + Head_Shift
+                    LineShape34.Y1 = 481 + Head_Shift
+                    LineShape20.Y2 = 470 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 14
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 296 + i)
-                    LineShape17.Y1 = 306 + i
-                    LineShape25.Y2 = 296 + i
-                    LineShape19.Y1 = 306 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 296 + Head_Shift)
+                    LineShape17.Y1 = 306 + Head_Shift
+                    LineShape25.Y2 = 296 + Head_Shift
+                    LineShape19.Y1 = 306 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 470 + i)
-                    LineShape18.Y2 = 470 + i
-                    LineShape34.Y1 = 481 + i
-                    LineShape20.Y2 = 470 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 470 + Head_Shift)
+                    LineShape18.Y2 = 470 + Head_Shift
+                    LineShape34.Y1 = 481 + Head_Shift
+                    LineShape20.Y2 = 470 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 13
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 296 + i)
-                    LineShape17.Y1 = 306 + i
-                    LineShape25.Y2 = 296 + i
-                    LineShape19.Y1 = 306 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 296 + Head_Shift)
+                    LineShape17.Y1 = 306 + Head_Shift
+                    LineShape25.Y2 = 296 + Head_Shift
+                    LineShape19.Y1 = 306 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 460 + i)
-                    LineShape18.Y2 = 460 + i
-                    LineShape34.Y1 = 471 + i
-                    LineShape20.Y2 = 460 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 460 + Head_Shift)
+                    LineShape18.Y2 = 460 + Head_Shift
+                    LineShape34.Y1 = 471 + Head_Shift
+                    LineShape20.Y2 = 460 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 12
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 306 + i)
-                    LineShape17.Y1 = 316 + i
-                    LineShape25.Y2 = 306 + i
-                    LineShape19.Y1 = 316 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 306 + Head_Shift)
+                    LineShape17.Y1 = 316 + Head_Shift
+                    LineShape25.Y2 = 306 + Head_Shift
+                    LineShape19.Y1 = 316 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 460 + i)
-                    LineShape18.Y2 = 460 + i
-                    LineShape34.Y1 = 471 + i
-                    LineShape20.Y2 = 460 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 460 + Head_Shift)
+                    LineShape18.Y2 = 460 + Head_Shift
+                    LineShape34.Y1 = 471 + Head_Shift
+                    LineShape20.Y2 = 460 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 Case 11
 
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 306 + i)
-                    LineShape17.Y1 = 316 + i
-                    LineShape25.Y2 = 306 + i
-                    LineShape19.Y1 = 316 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 306 + Head_Shift)
+                    LineShape17.Y1 = 316 + Head_Shift
+                    LineShape25.Y2 = 306 + Head_Shift
+                    LineShape19.Y1 = 316 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 450 + i)
-                    LineShape18.Y2 = 450 + i
-                    LineShape34.Y1 = 461 + i
-                    LineShape20.Y2 = 450 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 450 + Head_Shift)
+                    LineShape18.Y2 = 450 + Head_Shift
+                    LineShape34.Y1 = 461 + Head_Shift
+                    LineShape20.Y2 = 450 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
                 ' Same catch-all as on the port side: any value above -1 not listed above gets the
                 ' narrowest layout.
@@ -422,17 +422,17 @@ Partial Public Class form1
                     RectangleShape9.Visible = False
                     RectangleShape10.Visible = False
 
-                    RectangleShape5.Location = New Point(338, 316 + i)
-                    LineShape17.Y1 = 326 + i
-                    LineShape25.Y2 = 316 + i
-                    LineShape19.Y1 = 326 + i
-                    LineShape19.Y2 = 383 + i
+                    RectangleShape5.Location = New Point(338, 316 + Head_Shift)
+                    LineShape17.Y1 = 326 + Head_Shift
+                    LineShape25.Y2 = 316 + Head_Shift
+                    LineShape19.Y1 = 326 + Head_Shift
+                    LineShape19.Y2 = 383 + Head_Shift
 
-                    RectangleShape7.Location = New Point(338, 450 + i)
-                    LineShape18.Y2 = 450 + i
-                    LineShape34.Y1 = 461 + i
-                    LineShape20.Y2 = 450 + i
-                    LineShape20.Y1 = 393 + i
+                    RectangleShape7.Location = New Point(338, 450 + Head_Shift)
+                    LineShape18.Y2 = 450 + Head_Shift
+                    LineShape34.Y1 = 461 + Head_Shift
+                    LineShape20.Y2 = 450 + Head_Shift
+                    LineShape20.Y1 = 393 + Head_Shift
 
 
             End Select

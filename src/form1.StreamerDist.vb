@@ -5,8 +5,8 @@ Partial Class form1
     Public StreamerDist_X_SB As Double
     Public StreamerDist_X_PS As Double
     Public FeatherVector_LeadIn As Double
-    Public str_len_PS As Double
-    Public scl_add_d As Double
+    Public Tail_Shift_PS As Double
+    Public Head_Shift_PS As Double
     Public ang As Double
     Public radians As Double
     Public current As Double

@@ -9,185 +9,185 @@ Partial Public Class form1
     '********************************************************************************
 
     Sub Streamer_Move_PS()
-        str_len_PS = Convert.ToDouble(FeatherValue.Value) * 3.25
-        scl_add_d = Convert.ToDouble(FeatherValue.Value) * 0.4
+        Tail_Shift_PS = Convert.ToDouble(FeatherValue.Value) * 3.25
+        Head_Shift_PS = Convert.ToDouble(FeatherValue.Value) * 0.4
 
-        ' The line end, its tail oval and its label all add the same str_len_PS, so their fixed
-        ' offsets (+4, +1, -2) keep them together at any feather. With str_len_PS = 32.5,
+        ' The line end, its tail oval and its label all add the same Tail_Shift_PS, so their fixed
+        ' offsets (+4, +1, -2) keep them together at any feather. With Tail_Shift_PS = 32.5,
         ' CInt(325.5) rounds half to even and gives Y2 = 326.
-        LineShape83.Y2 = CInt(289 + 4 + str_len_PS)
+        LineShape83.Y2 = CInt(289 + 4 + Tail_Shift_PS)
         ' Only Y follows the feather. X stays at 1060 for tail ovals and 1075 for labels.
-        OvalShape37.Location = New Point(1060, CInt(290 + str_len_PS))
-        Label31.Location = New Point(1075, CInt(287 + str_len_PS))
+        OvalShape37.Location = New Point(1060, CInt(290 + Tail_Shift_PS))
+        Label31.Location = New Point(1075, CInt(287 + Tail_Shift_PS))
 
         ' Each streamer and its lead-in line share one Y1, so both must change together or the
-        ' streamer comes apart from its lead-in. With scl_add_d = 4 both get 297.
-        LineShape83.Y1 = CInt(293 + scl_add_d)
-        LineShape87.Y1 = CInt(293 + scl_add_d)
-        ' Head ovals sit at X 348 and move with scl_add_d, not with str_len_PS.
-        OvalShape41.Location = New Point(348, CInt(290 + scl_add_d))
+        ' streamer comes apart from its lead-in. With Head_Shift_PS = 4 both get 297.
+        LineShape83.Y1 = CInt(293 + Head_Shift_PS)
+        LineShape87.Y1 = CInt(293 + Head_Shift_PS)
+        ' Head ovals sit at X 348 and move with Head_Shift_PS, not with Tail_Shift_PS.
+        OvalShape41.Location = New Point(348, CInt(290 + Head_Shift_PS))
 
-        LineShape84.Y2 = CInt(299 + 4 + str_len_PS)
-        OvalShape38.Location = New Point(1060, CInt(300 + str_len_PS))
-        Label32.Location = New Point(1075, CInt(297 + str_len_PS))
+        LineShape84.Y2 = CInt(299 + 4 + Tail_Shift_PS)
+        OvalShape38.Location = New Point(1060, CInt(300 + Tail_Shift_PS))
+        Label32.Location = New Point(1075, CInt(297 + Tail_Shift_PS))
 
-        LineShape84.Y1 = CInt(303 + scl_add_d)
-        LineShape88.Y1 = CInt(303 + scl_add_d)
-        OvalShape42.Location = New Point(348, CInt(300 + scl_add_d))
+        LineShape84.Y1 = CInt(303 + Head_Shift_PS)
+        LineShape88.Y1 = CInt(303 + Head_Shift_PS)
+        OvalShape42.Location = New Point(348, CInt(300 + Head_Shift_PS))
 
-        LineShape1.Y2 = CInt(309 + 4 + str_len_PS)
-        OvalShape1.Location = New Point(1060, CInt(310 + str_len_PS))
-        Label33.Location = New Point(1075, CInt(307 + str_len_PS))
+        LineShape1.Y2 = CInt(309 + 4 + Tail_Shift_PS)
+        OvalShape1.Location = New Point(1060, CInt(310 + Tail_Shift_PS))
+        Label33.Location = New Point(1075, CInt(307 + Tail_Shift_PS))
 
-        LineShape1.Y1 = CInt(313 + scl_add_d)
-        LineShape43.Y1 = CInt(313 + scl_add_d)
-        OvalShape21.Location = New Point(348, CInt(310 + scl_add_d))
+        LineShape1.Y1 = CInt(313 + Head_Shift_PS)
+        LineShape43.Y1 = CInt(313 + Head_Shift_PS)
+        OvalShape21.Location = New Point(348, CInt(310 + Head_Shift_PS))
 
-        LineShape2.Y2 = CInt(319 + 4 + str_len_PS)
-        OvalShape2.Location = New Point(1060, CInt(320 + str_len_PS))
-        Label34.Location = New Point(1075, CInt(317 + str_len_PS))
+        LineShape2.Y2 = CInt(319 + 4 + Tail_Shift_PS)
+        OvalShape2.Location = New Point(1060, CInt(320 + Tail_Shift_PS))
+        Label34.Location = New Point(1075, CInt(317 + Tail_Shift_PS))
 
-        LineShape2.Y1 = CInt(323 + scl_add_d)
-        LineShape44.Y1 = CInt(323 + scl_add_d)
-        OvalShape22.Location = New Point(348, CInt(320 + scl_add_d))
+        LineShape2.Y1 = CInt(323 + Head_Shift_PS)
+        LineShape44.Y1 = CInt(323 + Head_Shift_PS)
+        OvalShape22.Location = New Point(348, CInt(320 + Head_Shift_PS))
 
-        LineShape3.Y2 = CInt(329 + 4 + str_len_PS)
-        OvalShape3.Location = New Point(1060, CInt(330 + str_len_PS))
-        Label35.Location = New Point(1075, CInt(327 + str_len_PS))
+        LineShape3.Y2 = CInt(329 + 4 + Tail_Shift_PS)
+        OvalShape3.Location = New Point(1060, CInt(330 + Tail_Shift_PS))
+        Label35.Location = New Point(1075, CInt(327 + Tail_Shift_PS))
 
-        LineShape3.Y1 = CInt(333 + scl_add_d)
-        LineShape45.Y1 = CInt(333 + scl_add_d)
-        OvalShape23.Location = New Point(348, CInt(330 + scl_add_d))
+        LineShape3.Y1 = CInt(333 + Head_Shift_PS)
+        LineShape45.Y1 = CInt(333 + Head_Shift_PS)
+        OvalShape23.Location = New Point(348, CInt(330 + Head_Shift_PS))
 
-        LineShape4.Y2 = CInt(339 + 4 + str_len_PS)
-        OvalShape4.Location = New Point(1060, CInt(340 + str_len_PS))
-        Label36.Location = New Point(1075, CInt(337 + str_len_PS))
+        LineShape4.Y2 = CInt(339 + 4 + Tail_Shift_PS)
+        OvalShape4.Location = New Point(1060, CInt(340 + Tail_Shift_PS))
+        Label36.Location = New Point(1075, CInt(337 + Tail_Shift_PS))
 
-        LineShape4.Y1 = CInt(343 + scl_add_d)
-        LineShape46.Y1 = CInt(343 + scl_add_d)
-        OvalShape24.Location = New Point(348, CInt(340 + scl_add_d))
+        LineShape4.Y1 = CInt(343 + Head_Shift_PS)
+        LineShape46.Y1 = CInt(343 + Head_Shift_PS)
+        OvalShape24.Location = New Point(348, CInt(340 + Head_Shift_PS))
 
-        LineShape5.Y2 = CInt(349 + 4 + str_len_PS)
-        OvalShape5.Location = New Point(1060, CInt(350 + str_len_PS))
-        Label37.Location = New Point(1075, CInt(347 + str_len_PS))
+        LineShape5.Y2 = CInt(349 + 4 + Tail_Shift_PS)
+        OvalShape5.Location = New Point(1060, CInt(350 + Tail_Shift_PS))
+        Label37.Location = New Point(1075, CInt(347 + Tail_Shift_PS))
 
-        LineShape5.Y1 = CInt(353 + scl_add_d)
-        Lineshape47.Y1 = CInt(353 + scl_add_d)
-        OvalShape25.Location = New Point(348, CInt(350 + scl_add_d))
+        LineShape5.Y1 = CInt(353 + Head_Shift_PS)
+        Lineshape47.Y1 = CInt(353 + Head_Shift_PS)
+        OvalShape25.Location = New Point(348, CInt(350 + Head_Shift_PS))
 
-        LineShape6.Y2 = CInt(359 + 4 + str_len_PS)
-        OvalShape6.Location = New Point(1060, CInt(360 + str_len_PS))
-        Label38.Location = New Point(1075, CInt(357 + str_len_PS))
+        LineShape6.Y2 = CInt(359 + 4 + Tail_Shift_PS)
+        OvalShape6.Location = New Point(1060, CInt(360 + Tail_Shift_PS))
+        Label38.Location = New Point(1075, CInt(357 + Tail_Shift_PS))
 
-        LineShape6.Y1 = CInt(363 + scl_add_d)
-        LineShape48.Y1 = CInt(363 + scl_add_d)
-        OvalShape26.Location = New Point(348, CInt(360 + scl_add_d))
+        LineShape6.Y1 = CInt(363 + Head_Shift_PS)
+        LineShape48.Y1 = CInt(363 + Head_Shift_PS)
+        OvalShape26.Location = New Point(348, CInt(360 + Head_Shift_PS))
 
-        LineShape7.Y2 = CInt(369 + 4 + str_len_PS)
-        OvalShape7.Location = New Point(1060, CInt(370 + str_len_PS))
-        Label39.Location = New Point(1075, CInt(367 + str_len_PS))
+        LineShape7.Y2 = CInt(369 + 4 + Tail_Shift_PS)
+        OvalShape7.Location = New Point(1060, CInt(370 + Tail_Shift_PS))
+        Label39.Location = New Point(1075, CInt(367 + Tail_Shift_PS))
 
-        LineShape7.Y1 = CInt(373 + scl_add_d)
-        LineShape49.Y1 = CInt(373 + scl_add_d)
-        OvalShape27.Location = New Point(348, CInt(370 + scl_add_d))
+        LineShape7.Y1 = CInt(373 + Head_Shift_PS)
+        LineShape49.Y1 = CInt(373 + Head_Shift_PS)
+        OvalShape27.Location = New Point(348, CInt(370 + Head_Shift_PS))
 
         ' The rows from here to LineShape10 use their own base values instead of a steady step of
         ' 10, so edit each row with its own numbers rather than copying a neighbour's.
-        LineShape8.Y2 = CInt(380 + 4 + str_len_PS)
-        OvalShape8.Location = New Point(1060, CInt(381 + str_len_PS))
-        Label40.Location = New Point(1075, CInt(377 + str_len_PS))
+        LineShape8.Y2 = CInt(380 + 4 + Tail_Shift_PS)
+        OvalShape8.Location = New Point(1060, CInt(381 + Tail_Shift_PS))
+        Label40.Location = New Point(1075, CInt(377 + Tail_Shift_PS))
 
-        LineShape8.Y1 = CInt(384 + scl_add_d)
-        LineShape50.Y1 = CInt(384 + scl_add_d)
-        OvalShape28.Location = New Point(348, CInt(381 + scl_add_d))
+        LineShape8.Y1 = CInt(384 + Head_Shift_PS)
+        LineShape50.Y1 = CInt(384 + Head_Shift_PS)
+        OvalShape28.Location = New Point(348, CInt(381 + Head_Shift_PS))
 
-        LineShape98.Y2 = CInt(385 + 4 + str_len_PS)
-        OvalShape20.Location = New Point(1060, CInt(386 + str_len_PS))
-        Label61.Location = New Point(1075, CInt(383 + str_len_PS))
+        LineShape98.Y2 = CInt(385 + 4 + Tail_Shift_PS)
+        OvalShape20.Location = New Point(1060, CInt(386 + Tail_Shift_PS))
+        Label61.Location = New Point(1075, CInt(383 + Tail_Shift_PS))
 
-        LineShape98.Y1 = CInt(389 + scl_add_d)
-        LineShape99.Y1 = CInt(389 + scl_add_d)
-        OvalShape48.Location = New Point(348, CInt(387 + scl_add_d))
+        LineShape98.Y1 = CInt(389 + Head_Shift_PS)
+        LineShape99.Y1 = CInt(389 + Head_Shift_PS)
+        OvalShape48.Location = New Point(348, CInt(387 + Head_Shift_PS))
 
-        LineShape9.Y2 = CInt(390 + 4 + str_len_PS)
-        OvalShape9.Location = New Point(1060, CInt(392 + str_len_PS))
-        Label41.Location = New Point(1075, CInt(387 + str_len_PS))
+        LineShape9.Y2 = CInt(390 + 4 + Tail_Shift_PS)
+        OvalShape9.Location = New Point(1060, CInt(392 + Tail_Shift_PS))
+        Label41.Location = New Point(1075, CInt(387 + Tail_Shift_PS))
 
-        LineShape9.Y1 = CInt(394 + scl_add_d)
-        LineShape51.Y1 = CInt(394 + scl_add_d)
-        OvalShape29.Location = New Point(348, CInt(392 + scl_add_d))
+        LineShape9.Y1 = CInt(394 + Head_Shift_PS)
+        LineShape51.Y1 = CInt(394 + Head_Shift_PS)
+        OvalShape29.Location = New Point(348, CInt(392 + Head_Shift_PS))
 
-        LineShape10.Y2 = CInt(399 + 4 + str_len_PS)
-        OvalShape10.Location = New Point(1060, CInt(401 + str_len_PS))
-        Label42.Location = New Point(1075, CInt(397 + str_len_PS))
+        LineShape10.Y2 = CInt(399 + 4 + Tail_Shift_PS)
+        OvalShape10.Location = New Point(1060, CInt(401 + Tail_Shift_PS))
+        Label42.Location = New Point(1075, CInt(397 + Tail_Shift_PS))
 
-        LineShape10.Y1 = CInt(403 + scl_add_d)
-        LineShape52.Y1 = CInt(403 + scl_add_d)
-        OvalShape30.Location = New Point(348, CInt(401 + scl_add_d))
+        LineShape10.Y1 = CInt(403 + Head_Shift_PS)
+        LineShape52.Y1 = CInt(403 + Head_Shift_PS)
+        OvalShape30.Location = New Point(348, CInt(401 + Head_Shift_PS))
 
-        LineShape11.Y2 = CInt(409 + 4 + str_len_PS)
-        OvalShape11.Location = New Point(1060, CInt(410 + str_len_PS))
-        Label43.Location = New Point(1075, CInt(407 + str_len_PS))
+        LineShape11.Y2 = CInt(409 + 4 + Tail_Shift_PS)
+        OvalShape11.Location = New Point(1060, CInt(410 + Tail_Shift_PS))
+        Label43.Location = New Point(1075, CInt(407 + Tail_Shift_PS))
 
-        LineShape11.Y1 = CInt(413 + scl_add_d)
-        LineShape53.Y1 = CInt(413 + scl_add_d)
-        OvalShape31.Location = New Point(348, CInt(410 + scl_add_d))
+        LineShape11.Y1 = CInt(413 + Head_Shift_PS)
+        LineShape53.Y1 = CInt(413 + Head_Shift_PS)
+        OvalShape31.Location = New Point(348, CInt(410 + Head_Shift_PS))
 
-        LineShape12.Y2 = CInt(419 + 4 + str_len_PS)
-        OvalShape12.Location = New Point(1060, CInt(420 + str_len_PS))
-        Label44.Location = New Point(1075, CInt(417 + str_len_PS))
+        LineShape12.Y2 = CInt(419 + 4 + Tail_Shift_PS)
+        OvalShape12.Location = New Point(1060, CInt(420 + Tail_Shift_PS))
+        Label44.Location = New Point(1075, CInt(417 + Tail_Shift_PS))
 
-        LineShape12.Y1 = CInt(423 + scl_add_d)
-        LineShape54.Y1 = CInt(423 + scl_add_d)
-        OvalShape32.Location = New Point(348, CInt(420 + scl_add_d))
+        LineShape12.Y1 = CInt(423 + Head_Shift_PS)
+        LineShape54.Y1 = CInt(423 + Head_Shift_PS)
+        OvalShape32.Location = New Point(348, CInt(420 + Head_Shift_PS))
 
-        LineShape13.Y2 = CInt(429 + 4 + str_len_PS)
-        OvalShape13.Location = New Point(1060, CInt(430 + str_len_PS))
-        Label45.Location = New Point(1075, CInt(427 + str_len_PS))
+        LineShape13.Y2 = CInt(429 + 4 + Tail_Shift_PS)
+        OvalShape13.Location = New Point(1060, CInt(430 + Tail_Shift_PS))
+        Label45.Location = New Point(1075, CInt(427 + Tail_Shift_PS))
 
-        LineShape13.Y1 = CInt(433 + scl_add_d)
-        LineShape55.Y1 = CInt(433 + scl_add_d)
-        OvalShape33.Location = New Point(348, CInt(430 + scl_add_d))
+        LineShape13.Y1 = CInt(433 + Head_Shift_PS)
+        LineShape55.Y1 = CInt(433 + Head_Shift_PS)
+        OvalShape33.Location = New Point(348, CInt(430 + Head_Shift_PS))
 
-        LineShape14.Y2 = CInt(439 + 4 + str_len_PS)
-        OvalShape14.Location = New Point(1060, CInt(440 + str_len_PS))
-        Label46.Location = New Point(1075, CInt(437 + str_len_PS))
+        LineShape14.Y2 = CInt(439 + 4 + Tail_Shift_PS)
+        OvalShape14.Location = New Point(1060, CInt(440 + Tail_Shift_PS))
+        Label46.Location = New Point(1075, CInt(437 + Tail_Shift_PS))
 
-        LineShape14.Y1 = CInt(443 + scl_add_d)
-        LineShape56.Y1 = CInt(443 + scl_add_d)
-        OvalShape34.Location = New Point(348, CInt(440 + scl_add_d))
+        LineShape14.Y1 = CInt(443 + Head_Shift_PS)
+        LineShape56.Y1 = CInt(443 + Head_Shift_PS)
+        OvalShape34.Location = New Point(348, CInt(440 + Head_Shift_PS))
 
-        LineShape15.Y2 = CInt(449 + 4 + str_len_PS)
-        OvalShape15.Location = New Point(1060, CInt(450 + str_len_PS))
-        Label47.Location = New Point(1075, CInt(447 + str_len_PS))
+        LineShape15.Y2 = CInt(449 + 4 + Tail_Shift_PS)
+        OvalShape15.Location = New Point(1060, CInt(450 + Tail_Shift_PS))
+        Label47.Location = New Point(1075, CInt(447 + Tail_Shift_PS))
 
-        LineShape15.Y1 = CInt(453 + scl_add_d)
-        LineShape57.Y1 = CInt(453 + scl_add_d)
-        OvalShape35.Location = New Point(348, CInt(450 + scl_add_d))
+        LineShape15.Y1 = CInt(453 + Head_Shift_PS)
+        LineShape57.Y1 = CInt(453 + Head_Shift_PS)
+        OvalShape35.Location = New Point(348, CInt(450 + Head_Shift_PS))
 
-        LineShape16.Y2 = CInt(459 + 4 + str_len_PS)
-        OvalShape16.Location = New Point(1060, CInt(460 + str_len_PS))
-        Label48.Location = New Point(1075, CInt(457 + str_len_PS))
+        LineShape16.Y2 = CInt(459 + 4 + Tail_Shift_PS)
+        OvalShape16.Location = New Point(1060, CInt(460 + Tail_Shift_PS))
+        Label48.Location = New Point(1075, CInt(457 + Tail_Shift_PS))
 
-        LineShape16.Y1 = CInt(463 + scl_add_d)
-        LineShape58.Y1 = CInt(463 + scl_add_d)
-        OvalShape36.Location = New Point(348, CInt(460 + scl_add_d))
+        LineShape16.Y1 = CInt(463 + Head_Shift_PS)
+        LineShape58.Y1 = CInt(463 + Head_Shift_PS)
+        OvalShape36.Location = New Point(348, CInt(460 + Head_Shift_PS))
 
-        LineShape85.Y2 = CInt(469 + 4 + str_len_PS)
-        OvalShape39.Location = New Point(1060, CInt(470 + str_len_PS))
-        Label49.Location = New Point(1075, CInt(467 + str_len_PS))
+        LineShape85.Y2 = CInt(469 + 4 + Tail_Shift_PS)
+        OvalShape39.Location = New Point(1060, CInt(470 + Tail_Shift_PS))
+        Label49.Location = New Point(1075, CInt(467 + Tail_Shift_PS))
 
-        LineShape85.Y1 = CInt(473 + scl_add_d)
-        LineShape89.Y1 = CInt(473 + scl_add_d)
-        OvalShape43.Location = New Point(348, CInt(470 + scl_add_d))
+        LineShape85.Y1 = CInt(473 + Head_Shift_PS)
+        LineShape89.Y1 = CInt(473 + Head_Shift_PS)
+        OvalShape43.Location = New Point(348, CInt(470 + Head_Shift_PS))
 
-        LineShape86.Y2 = CInt(479 + 4 + str_len_PS)
-        OvalShape40.Location = New Point(1060, CInt(480 + str_len_PS))
-        Label50.Location = New Point(1075, CInt(477 + str_len_PS))
+        LineShape86.Y2 = CInt(479 + 4 + Tail_Shift_PS)
+        OvalShape40.Location = New Point(1060, CInt(480 + Tail_Shift_PS))
+        Label50.Location = New Point(1075, CInt(477 + Tail_Shift_PS))
 
-        LineShape86.Y1 = CInt(483 + scl_add_d)
-        LineShape90.Y1 = CInt(483 + scl_add_d)
-        OvalShape44.Location = New Point(348, CInt(480 + scl_add_d))
+        LineShape86.Y1 = CInt(483 + Head_Shift_PS)
+        LineShape90.Y1 = CInt(483 + Head_Shift_PS)
+        OvalShape44.Location = New Point(348, CInt(480 + Head_Shift_PS))
 
     End Sub
     ''' <summary>

@@ -623,7 +623,7 @@ Partial Public Class form1
 
         Dim AlphaPercent As Integer = (FeatherValue.Value * 3.25)
 
-        i = FeatherValue.Value * 0.4
+        Head_Shift = FeatherValue.Value * 0.4
 
         If Obstr_SB.Checked = True Then
 
@@ -761,7 +761,7 @@ Partial Public Class form1
 
     Private Sub Feather_PS_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_PS.CheckedChanged
 
-        i = FeatherValue.Value * 0.4
+        Head_Shift = FeatherValue.Value * 0.4
 
         Dim Meters As Integer
 
