@@ -18,10 +18,10 @@ Partial Public Class form1
     ''' </summary>
     Private Sub Feather_SB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_SB.Click
 
-        Dim a As Integer
-        ' Feather scales the spinner by 3.25 pixels per unit. The Double is rounded into an
+        Dim Streamer_Count As Integer
+        ' Buoy_Shift scales the spinner by 3.25 pixels per unit. The Double is rounded into an
         ' Integer with ties to even, so 10 gives 32.5 and becomes 32, and 12 gives 39.
-        Dim Feather As Integer = Convert.ToDouble(FeatherValue.Value) * 3.25
+        Dim Buoy_Shift As Integer = FeatherValue.Value * 3.25
 
         'message when clicking feather but there is not streamer in the water 
         If Streamer_No.Value = 0 Then
@@ -46,181 +46,181 @@ Partial Public Class form1
         ' odd count and LineShape35 starts 10 pixels lower at each even count, so the drawn spread
         ' widens one side at a time. A count of 0, or any count without a case, leaves both lines
         ' where they were.
-        a = Convert.ToInt32(Streamer_No.Value)
+        Streamer_Count = Streamer_No.Value
 
-        ' Screen Y grows downward, so a starboard feather subtracts Feather and draws both lines
-        ' higher, while port adds it. For example, 5 streamers with Feather 32 give Y2 = 328 and
+        ' Screen Y grows downward, so a starboard feather subtracts Buoy_Shift and draws both lines
+        ' higher, while port adds it. For example, 5 streamers with Buoy_Shift 32 give Y2 = 328 and
         ' Y1 = 374.
         If Feather_SB.Checked = True Then
 
-            Select Case a
+            Select Case Streamer_Count
 
                 Case 1
-                    LineShape26.Y2 = 386 - Feather
-                    LineShape35.Y1 = 389 - Feather
+                    LineShape26.Y2 = 386 - Buoy_Shift
+                    LineShape35.Y1 = 389 - Buoy_Shift
 
                 Case 2
-                    LineShape26.Y2 = 381 - Feather
-                    LineShape35.Y1 = 397 - Feather
+                    LineShape26.Y2 = 381 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
 
                 Case 3
-                    LineShape26.Y2 = 370 - Feather
-                    LineShape35.Y1 = 397 - Feather
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
 
                 Case 4
-                    LineShape26.Y2 = 370 - Feather
-                    LineShape35.Y1 = 406 - Feather
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
 
                 Case 5
-                    LineShape26.Y2 = 360 - Feather
-                    LineShape35.Y1 = 406 - Feather
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
 
                 Case 6
-                    LineShape26.Y2 = 360 - Feather
-                    LineShape35.Y1 = 416 - Feather
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
 
 
                 Case 7
-                    LineShape26.Y2 = 350 - Feather
-                    LineShape35.Y1 = 416 - Feather
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
 
                 Case 8
-                    LineShape26.Y2 = 350 - Feather
-                    LineShape35.Y1 = 426 - Feather
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
 
                 Case 9
-                    LineShape26.Y2 = 340 - Feather
-                    LineShape35.Y1 = 426 - Feather
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
 
                 Case 10
-                    LineShape26.Y2 = 340 - Feather
-                    LineShape35.Y1 = 436 - Feather
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
 
                 Case 11
-                    LineShape26.Y2 = 330 - Feather
-                    LineShape35.Y1 = 436 - Feather
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
 
                 Case 12
-                    LineShape26.Y2 = 330 - Feather
-                    LineShape35.Y1 = 446 - Feather
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
 
                 Case 13
-                    LineShape26.Y2 = 320 - Feather
-                    LineShape35.Y1 = 446 - Feather
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
 
                 Case 14
-                    LineShape26.Y2 = 320 - Feather
-                    LineShape35.Y1 = 456 - Feather
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
 
                 Case 15
-                    LineShape26.Y2 = 310 - Feather
-                    LineShape35.Y1 = 456 - Feather
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
 
                 Case 16
-                    LineShape26.Y2 = 310 - Feather
-                    LineShape35.Y1 = 466 - Feather
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
 
                 Case 17
-                    LineShape26.Y2 = 300 - Feather
-                    LineShape35.Y1 = 466 - Feather
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
 
                 Case 18
-                    LineShape26.Y2 = 300 - Feather
-                    LineShape35.Y1 = 476 - Feather
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
 
                 Case 19
-                    LineShape26.Y2 = 290 - Feather
-                    LineShape35.Y1 = 476 - Feather
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
 
                 Case 20
-                    LineShape26.Y2 = 290 - Feather
-                    LineShape35.Y1 = 486 - Feather
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 486 - Buoy_Shift
 
             End Select
 
         ElseIf Feather_PS.Checked = True Then
 
-            Select Case a
+            Select Case Streamer_Count
 
                 Case 1
-                    LineShape26.Y2 = 386 + Feather
-                    LineShape35.Y1 = 389 + Feather
+                    LineShape26.Y2 = 386 + Buoy_Shift
+                    LineShape35.Y1 = 389 + Buoy_Shift
 
                 Case 2
-                    LineShape26.Y2 = 381 + Feather
-                    LineShape35.Y1 = 397 + Feather
+                    LineShape26.Y2 = 381 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
 
                 Case 3
-                    LineShape26.Y2 = 370 + Feather
-                    LineShape35.Y1 = 397 + Feather
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
 
                 Case 4
-                    LineShape26.Y2 = 370 + Feather
-                    LineShape35.Y1 = 406 + Feather
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
 
                 Case 5
-                    LineShape26.Y2 = 360 + Feather
-                    LineShape35.Y1 = 406 + Feather
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
 
                 Case 6
-                    LineShape26.Y2 = 360 + Feather
-                    LineShape35.Y1 = 416 + Feather
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
 
                 Case 7
-                    LineShape26.Y2 = 350 + Feather
-                    LineShape35.Y1 = 416 + Feather
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
 
                 Case 8
-                    LineShape26.Y2 = 350 + Feather
-                    LineShape35.Y1 = 426 + Feather
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
 
                 Case 9
-                    LineShape26.Y2 = 340 + Feather
-                    LineShape35.Y1 = 426 + Feather
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
 
                 Case 10
-                    LineShape26.Y2 = 340 + Feather
-                    LineShape35.Y1 = 436 + Feather
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
 
                 Case 11
-                    LineShape26.Y2 = 330 + Feather
-                    LineShape35.Y1 = 436 + Feather
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
 
                 Case 12
-                    LineShape26.Y2 = 330 + Feather
-                    LineShape35.Y1 = 446 + Feather
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
 
                 Case 13
-                    LineShape26.Y2 = 320 + Feather
-                    LineShape35.Y1 = 446 + Feather
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
 
                 Case 14
-                    LineShape26.Y2 = 320 + Feather
-                    LineShape35.Y1 = 456 + Feather
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
 
                 Case 15
-                    LineShape26.Y2 = 310 + Feather
-                    LineShape35.Y1 = 456 + Feather
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
 
                 Case 16
-                    LineShape26.Y2 = 310 + Feather
-                    LineShape35.Y1 = 466 + Feather
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
 
                 Case 17
-                    LineShape26.Y2 = 300 + Feather
-                    LineShape35.Y1 = 466 + Feather
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
 
                 Case 18
-                    LineShape26.Y2 = 300 + Feather
-                    LineShape35.Y1 = 476 + Feather
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
 
                 Case 19
-                    LineShape26.Y2 = 290 + Feather
-                    LineShape35.Y1 = 476 + Feather
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
 
                 Case 20
-                    LineShape26.Y2 = 290 + Feather
-                    LineShape35.Y1 = 486 + Feather
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 486 + Buoy_Shift
 
             End Select
 
@@ -246,8 +246,8 @@ Partial Public Class form1
 
 
     Private Sub Feather_PS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_PS.Click
-        Dim a As Integer
-        Dim Feather As Integer = Convert.ToDouble(FeatherValue.Value) * 3.25
+        Dim Streamer_Count As Integer
+        Dim Buoy_Shift As Integer = FeatherValue.Value * 3.25
 
         'message when clicking feather but there is not streamer in the water 
         If Streamer_No.Value = 0 Then
@@ -267,177 +267,177 @@ Partial Public Class form1
 
 
         ' Same count table as Feather_SB_Click, counts 1 to 20.
-        a = Convert.ToInt32(Streamer_No.Value)
+        Streamer_Count = Streamer_No.Value
 
         If Feather_SB.Checked = True Then
 
-            Select Case a
+            Select Case Streamer_Count
 
                 Case 1
-                    LineShape26.Y2 = 386 - Feather
-                    LineShape35.Y1 = 389 - Feather
+                    LineShape26.Y2 = 386 - Buoy_Shift
+                    LineShape35.Y1 = 389 - Buoy_Shift
 
                 Case 2
-                    LineShape26.Y2 = 381 - Feather
-                    LineShape35.Y1 = 397 - Feather
+                    LineShape26.Y2 = 381 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
 
                 Case 3
-                    LineShape26.Y2 = 370 - Feather
-                    LineShape35.Y1 = 397 - Feather
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
 
                 Case 4
-                    LineShape26.Y2 = 370 - Feather
-                    LineShape35.Y1 = 406 - Feather
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
 
                 Case 5
-                    LineShape26.Y2 = 360 - Feather
-                    LineShape35.Y1 = 406 - Feather
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
 
                 Case 6
-                    LineShape26.Y2 = 360 - Feather
-                    LineShape35.Y1 = 416 - Feather
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
 
                 Case 7
-                    LineShape26.Y2 = 350 - Feather
-                    LineShape35.Y1 = 416 - Feather
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
 
                 Case 8
-                    LineShape26.Y2 = 350 - Feather
-                    LineShape35.Y1 = 426 - Feather
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
 
                 Case 9
-                    LineShape26.Y2 = 340 - Feather
-                    LineShape35.Y1 = 426 - Feather
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
 
                 Case 10
-                    LineShape26.Y2 = 340 - Feather
-                    LineShape35.Y1 = 436 - Feather
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
 
                 Case 11
-                    LineShape26.Y2 = 330 - Feather
-                    LineShape35.Y1 = 436 - Feather
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
 
                 Case 12
-                    LineShape26.Y2 = 330 - Feather
-                    LineShape35.Y1 = 446 - Feather
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
 
                 Case 13
-                    LineShape26.Y2 = 320 - Feather
-                    LineShape35.Y1 = 446 - Feather
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
 
                 Case 14
-                    LineShape26.Y2 = 320 - Feather
-                    LineShape35.Y1 = 456 - Feather
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
 
                 Case 15
-                    LineShape26.Y2 = 310 - Feather
-                    LineShape35.Y1 = 456 - Feather
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
 
                 Case 16
-                    LineShape26.Y2 = 310 - Feather
-                    LineShape35.Y1 = 466 - Feather
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
 
                 Case 17
-                    LineShape26.Y2 = 300 - Feather
-                    LineShape35.Y1 = 466 - Feather
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
 
                 Case 18
-                    LineShape26.Y2 = 300 - Feather
-                    LineShape35.Y1 = 476 - Feather
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
 
                 Case 19
-                    LineShape26.Y2 = 290 - Feather
-                    LineShape35.Y1 = 476 - Feather
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
 
                 Case 20
-                    LineShape26.Y2 = 290 - Feather
-                    LineShape35.Y1 = 486 - Feather
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 486 - Buoy_Shift
 
             End Select
 
         ElseIf Feather_PS.Checked = True Then
 
-            Select Case a
+            Select Case Streamer_Count
 
                 Case 1
-                    LineShape26.Y2 = 386 + Feather
-                    LineShape35.Y1 = 389 + Feather
+                    LineShape26.Y2 = 386 + Buoy_Shift
+                    LineShape35.Y1 = 389 + Buoy_Shift
 
                 Case 2
-                    LineShape26.Y2 = 381 + Feather
-                    LineShape35.Y1 = 397 + Feather
+                    LineShape26.Y2 = 381 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
 
                 Case 3
-                    LineShape26.Y2 = 370 + Feather
-                    LineShape35.Y1 = 397 + Feather
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
 
                 Case 4
-                    LineShape26.Y2 = 370 + Feather
-                    LineShape35.Y1 = 406 + Feather
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
 
                 Case 5
-                    LineShape26.Y2 = 360 + Feather
-                    LineShape35.Y1 = 406 + Feather
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
 
                 Case 6
-                    LineShape26.Y2 = 360 + Feather
-                    LineShape35.Y1 = 416 + Feather
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
 
                 Case 7
-                    LineShape26.Y2 = 350 + Feather
-                    LineShape35.Y1 = 416 + Feather
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
 
                 Case 8
-                    LineShape26.Y2 = 350 + Feather
-                    LineShape35.Y1 = 426 + Feather
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
 
                 Case 9
-                    LineShape26.Y2 = 340 + Feather
-                    LineShape35.Y1 = 426 + Feather
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
 
                 Case 10
-                    LineShape26.Y2 = 340 + Feather
-                    LineShape35.Y1 = 436 + Feather
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
 
                 Case 11
-                    LineShape26.Y2 = 330 + Feather
-                    LineShape35.Y1 = 436 + Feather
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
 
                 Case 12
-                    LineShape26.Y2 = 330 + Feather
-                    LineShape35.Y1 = 446 + Feather
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
 
                 Case 13
-                    LineShape26.Y2 = 320 + Feather
-                    LineShape35.Y1 = 446 + Feather
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
 
                 Case 14
-                    LineShape26.Y2 = 320 + Feather
-                    LineShape35.Y1 = 456 + Feather
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
 
                 Case 15
-                    LineShape26.Y2 = 310 + Feather
-                    LineShape35.Y1 = 456 + Feather
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
 
                 Case 16
-                    LineShape26.Y2 = 310 + Feather
-                    LineShape35.Y1 = 466 + Feather
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
 
                 Case 17
-                    LineShape26.Y2 = 300 + Feather
-                    LineShape35.Y1 = 466 + Feather
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
 
                 Case 18
-                    LineShape26.Y2 = 300 + Feather
-                    LineShape35.Y1 = 476 + Feather
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
 
                 Case 19
-                    LineShape26.Y2 = 290 + Feather
-                    LineShape35.Y1 = 476 + Feather
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
 
                 Case 20
-                    LineShape26.Y2 = 290 + Feather
-                    LineShape35.Y1 = 486 + Feather
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 486 + Buoy_Shift
 
             End Select
 

@@ -176,151 +176,151 @@ Partial Public Class form1
         '2500/770.508 pixels = 3.25
 
         'Note: Should be a percent of envelope
-        Dim temp_31 As Double
+        Dim Buoy_Shift As Double
 
         ' The feather value is scaled to pixels. Example: FeatherValue 10 gives 10 * 3.25 = 32.5
         ' px.
-        temp_31 = CDbl(FeatherValue.Value) * 3.25 '155 * 3.25
+        Buoy_Shift = FeatherValue.Value * 3.25 '155 * 3.25
 
         ' CInt rounds a fractional value to the nearest whole number before the case is chosen.
-        Dim strmr_ctr As Integer = CInt(Streamer_No.Value)
+        Dim Streamer_Count As Integer = CInt(Streamer_No.Value)
 
         ' Starboard subtracts the offset, moving both lines up the screen, and port adds it,
         ' moving them down. Both branches use the same base numbers, so the two sides mirror each
         ' other.
         If Feather_SB.Checked = True Then
-            Select Case strmr_ctr
+            Select Case Streamer_Count
                 ' From streamer 3 on, LineShape26.Y2 drops 10 px at each odd number and
                 ' LineShape35.Y1 rises 10 px at each even number, so the gap between the two lines
                 ' grows with the streamer. Example, streamer 5 to starboard with an offset of
                 ' 32.5: 360 - 32.5 = 327.5 and 406 - 32.5 = 373.5, a gap of 46 px. Y1 and Y2 are
                 ' Integer, so fractional results are stored rounded to whole pixels.
                 Case Is = 1
-                    LineShape26.Y2 = 386 - temp_31
-                    LineShape35.Y1 = 389 - temp_31
+                    LineShape26.Y2 = 386 - Buoy_Shift
+                    LineShape35.Y1 = 389 - Buoy_Shift
                 Case Is = 2
-                    LineShape26.Y2 = 381 - temp_31
-                    LineShape35.Y1 = 397 - temp_31
+                    LineShape26.Y2 = 381 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
                 Case Is = 3
-                    LineShape26.Y2 = 370 - temp_31
-                    LineShape35.Y1 = 397 - temp_31
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
                 Case Is = 4
-                    LineShape26.Y2 = 370 - temp_31
-                    LineShape35.Y1 = 406 - temp_31
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
                 Case Is = 5
-                    LineShape26.Y2 = 360 - temp_31
-                    LineShape35.Y1 = 406 - temp_31
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
                 Case Is = 6
-                    LineShape26.Y2 = 360 - temp_31
-                    LineShape35.Y1 = 416 - temp_31
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
                 Case Is = 7
-                    LineShape26.Y2 = 350 - temp_31
-                    LineShape35.Y1 = 416 - temp_31
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
                 Case Is = 8
-                    LineShape26.Y2 = 350 - temp_31
-                    LineShape35.Y1 = 426 - temp_31
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
                 Case Is = 9
-                    LineShape26.Y2 = 340 - temp_31
-                    LineShape35.Y1 = 426 - temp_31
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
                 Case Is = 10
-                    LineShape26.Y2 = 340 - temp_31
-                    LineShape35.Y1 = 436 - temp_31
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
                 Case Is = 11
-                    LineShape26.Y2 = 330 - temp_31
-                    LineShape35.Y1 = 436 - temp_31
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
                 Case Is = 12
-                    LineShape26.Y2 = 330 - temp_31
-                    LineShape35.Y1 = 446 - temp_31
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
                 Case Is = 13
-                    LineShape26.Y2 = 320 - temp_31
-                    LineShape35.Y1 = 446 - temp_31
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
                 Case Is = 14
-                    LineShape26.Y2 = 320 - temp_31
-                    LineShape35.Y1 = 456 - temp_31
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
                 Case Is = 15
-                    LineShape26.Y2 = 310 - temp_31
-                    LineShape35.Y1 = 456 - temp_31
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
                 Case Is = 16
-                    LineShape26.Y2 = 310 - temp_31
-                    LineShape35.Y1 = 466 - temp_31
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
                 Case Is = 17
-                    LineShape26.Y2 = 300 - temp_31
-                    LineShape35.Y1 = 466 - temp_31
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
                 Case Is = 18
-                    LineShape26.Y2 = 300 - temp_31
-                    LineShape35.Y1 = 476 - temp_31
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
                 Case Is = 19
-                    LineShape26.Y2 = 290 - temp_31
-                    LineShape35.Y1 = 476 - temp_31
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
                 Case Is = 20
-                    LineShape26.Y2 = 290 - temp_31
-                    LineShape35.Y1 = 486 - temp_31
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 486 - Buoy_Shift
             End Select
 
         ElseIf Feather_PS.Checked = True Then
             ' These base values must match the starboard table case for case. Change a base in one
             ' table and the port and starboard positions no longer mirror.
-            Select Case strmr_ctr 'swap origins
+            Select Case Streamer_Count 'swap origins
                 Case Is = 1
-                    LineShape26.Y2 = 386 + temp_31
-                    LineShape35.Y1 = 389 + temp_31
+                    LineShape26.Y2 = 386 + Buoy_Shift
+                    LineShape35.Y1 = 389 + Buoy_Shift
                 Case Is = 2
-                    LineShape26.Y2 = 381 + temp_31
-                    LineShape35.Y1 = 397 + temp_31
+                    LineShape26.Y2 = 381 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
                 Case Is = 3
-                    LineShape26.Y2 = 370 + temp_31
-                    LineShape35.Y1 = 397 + temp_31
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
                 Case Is = 4
-                    LineShape26.Y2 = 370 + temp_31
-                    LineShape35.Y1 = 406 + temp_31
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
                 Case Is = 5
-                    LineShape26.Y2 = 360 + temp_31
-                    LineShape35.Y1 = 406 + temp_31
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
                 Case Is = 6
-                    LineShape26.Y2 = 360 + temp_31
-                    LineShape35.Y1 = 416 + temp_31
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
                 Case Is = 7
-                    LineShape26.Y2 = 350 + temp_31
-                    LineShape35.Y1 = 416 + temp_31
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
                 Case Is = 8
-                    LineShape26.Y2 = 350 + temp_31
-                    LineShape35.Y1 = 426 + temp_31
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
                 Case Is = 9
-                    LineShape26.Y2 = 340 + temp_31
-                    LineShape35.Y1 = 426 + temp_31
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
                 Case Is = 10
-                    LineShape26.Y2 = 340 + temp_31
-                    LineShape35.Y1 = 436 + temp_31
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
                 Case Is = 11
-                    LineShape26.Y2 = 330 + temp_31
-                    LineShape35.Y1 = 436 + temp_31
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
                 Case Is = 12
-                    LineShape26.Y2 = 330 + temp_31
-                    LineShape35.Y1 = 446 + temp_31
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
                 Case Is = 13
-                    LineShape26.Y2 = 320 + temp_31
-                    LineShape35.Y1 = 446 + temp_31
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
                 Case Is = 14
-                    LineShape26.Y2 = 320 + temp_31
-                    LineShape35.Y1 = 456 + temp_31
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
                 Case Is = 15
-                    LineShape26.Y2 = 310 + temp_31
-                    LineShape35.Y1 = 456 + temp_31
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
                 Case Is = 16
-                    LineShape26.Y2 = 310 + temp_31
-                    LineShape35.Y1 = 466 + temp_31
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
                 Case Is = 17
-                    LineShape26.Y2 = 300 + temp_31
-                    LineShape35.Y1 = 466 + temp_31
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
                 Case Is = 18
-                    LineShape26.Y2 = 300 + temp_31
-                    LineShape35.Y1 = 476 + temp_31
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
                 Case Is = 19
-                    LineShape26.Y2 = 290 + temp_31
-                    LineShape35.Y1 = 476 + temp_31
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
                 Case Is = 20
-                    LineShape26.Y2 = 290 + temp_31
-                    LineShape35.Y1 = 486 + temp_31
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 486 + Buoy_Shift
             End Select
         End If
 
@@ -328,7 +328,7 @@ Partial Public Class form1
 
     ''' <summary>
     ''' Places the distance lines at their unfeathered base positions, but only when neither feather
-    ''' box is checked. temp_31 is always 0 here, so each case takes its base value unchanged.
+    ''' box is checked. Buoy_Shift is always 0 here, so each case takes its base value unchanged.
     ''' </summary>
     Sub TailBuoy_DistLines_2()
         '2013 = 155 ft dist spacing between Streamer_No 1 -> 20
@@ -336,76 +336,76 @@ Partial Public Class form1
         '2500/770.508 pixels = 3.25
 
         'Note: Should be a percent of envelope
-        Dim temp_31 As Double
+        Dim Buoy_Shift As Double
 
-        temp_31 = CDbl(0) * 3.25 '155 * 3.25
+        Buoy_Shift = 0 * 3.25 '155 * 3.25
 
-        Dim strmr_ctr As Integer = CInt(Streamer_No.Value)
+        Dim Streamer_Count As Integer = CInt(Streamer_No.Value)
 
         If Feather_SB.Checked = False And Feather_PS.Checked = False Then
             ' Same base table as TailBuoy_DistLines. Keep the two in step when a base value
             ' changes.
-            Select Case strmr_ctr
+            Select Case Streamer_Count
                 Case Is = 1
-                    LineShape26.Y2 = 386 - temp_31
-                    LineShape35.Y1 = 389 - temp_31
+                    LineShape26.Y2 = 386 - Buoy_Shift
+                    LineShape35.Y1 = 389 - Buoy_Shift
                 Case Is = 2
-                    LineShape26.Y2 = 381 - temp_31
-                    LineShape35.Y1 = 397 - temp_31
+                    LineShape26.Y2 = 381 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
                 Case Is = 3
-                    LineShape26.Y2 = 370 - temp_31
-                    LineShape35.Y1 = 397 - temp_31
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
                 Case Is = 4
-                    LineShape26.Y2 = 370 - temp_31
-                    LineShape35.Y1 = 406 - temp_31
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
                 Case Is = 5
-                    LineShape26.Y2 = 360 - temp_31
-                    LineShape35.Y1 = 406 - temp_31
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
                 Case Is = 6
-                    LineShape26.Y2 = 360 - temp_31
-                    LineShape35.Y1 = 416 - temp_31
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
                 Case Is = 7
-                    LineShape26.Y2 = 350 - temp_31
-                    LineShape35.Y1 = 416 - temp_31
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
                 Case Is = 8
-                    LineShape26.Y2 = 350 - temp_31
-                    LineShape35.Y1 = 426 - temp_31
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
                 Case Is = 9
-                    LineShape26.Y2 = 340 - temp_31
-                    LineShape35.Y1 = 426 - temp_31
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
                 Case Is = 10
-                    LineShape26.Y2 = 340 - temp_31
-                    LineShape35.Y1 = 436 - temp_31
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
                 Case Is = 11
-                    LineShape26.Y2 = 330 - temp_31
-                    LineShape35.Y1 = 436 - temp_31
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
                 Case Is = 12
-                    LineShape26.Y2 = 330 - temp_31
-                    LineShape35.Y1 = 446 - temp_31
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
                 Case Is = 13
-                    LineShape26.Y2 = 320 - temp_31
-                    LineShape35.Y1 = 446 - temp_31
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
                 Case Is = 14
-                    LineShape26.Y2 = 320 - temp_31
-                    LineShape35.Y1 = 456 - temp_31
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
                 Case Is = 15
-                    LineShape26.Y2 = 310 - temp_31
-                    LineShape35.Y1 = 456 - temp_31
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
                 Case Is = 16
-                    LineShape26.Y2 = 310 - temp_31
-                    LineShape35.Y1 = 466 - temp_31
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
                 Case Is = 17
-                    LineShape26.Y2 = 300 - temp_31
-                    LineShape35.Y1 = 466 - temp_31
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
                 Case Is = 18
-                    LineShape26.Y2 = 300 - temp_31
-                    LineShape35.Y1 = 476 - temp_31
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
                 Case Is = 19
-                    LineShape26.Y2 = 290 - temp_31
-                    LineShape35.Y1 = 476 - temp_31
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
                 Case Is = 20
-                    LineShape26.Y2 = 290 - temp_31
-                    LineShape35.Y1 = 486 - temp_31
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 486 - Buoy_Shift
             End Select
         End If
 

@@ -544,9 +544,6 @@ Partial Public Class form1
 
     Private Sub FeatherValue_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FeatherValue.ValueChanged
 
-        ' here we go on for the correct vessel's layout
-        Dim AlphaPercent As Double = (FeatherValue.Value * 3.25)
-
         ' calculate the towing speed while rudder is on
         Speed = NumericUpDown3.Value
 
@@ -616,12 +613,12 @@ Partial Public Class form1
 
     Private Sub Feather_SB_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_SB.CheckedChanged
 
-        ' AlphaPercent below is a whole pixel offset, rounded half to even. A feather of 10 gives
+        ' Buoy_Shift below is a whole pixel offset, rounded half to even. A feather of 10 gives
         ' 32.5, stored as 32.
-        Dim Alpha, Meters As Integer
+        Dim Streamer_Count As Integer
         ' read features value of the numericupdown
 
-        Dim AlphaPercent As Integer = (FeatherValue.Value * 3.25)
+        Dim Buoy_Shift As Integer = (FeatherValue.Value * 3.25)
 
         Head_Shift = FeatherValue.Value * 0.4
 
@@ -638,120 +635,120 @@ Partial Public Class form1
         End If
 
 
-        Meters = Streamer_No.Value
+        Streamer_Count = Streamer_No.Value
 
-        ' Both lines shift by the same AlphaPercent, so for a given streamer count the gap between
+        ' Both lines shift by the same Buoy_Shift, so for a given streamer count the gap between
         ' LineShape26.Y2 and LineShape35.Y1 stays fixed. Six streamers at feather 10 give 360 - 32
         ' = 328 and 416 - 32 = 384. Unchecking skips this block and leaves the lines where they
         ' were last set.
         If Feather_SB.Checked = True Then
 
-            ' Meters holds the streamer count. Only counts 1 to 20 have a case; any other count
+            ' Only streamer counts 1 to 20 have a case; any other count
             ' leaves both lines unchanged. From two streamers up, each added streamer moves one
             ' base by 9 to 11 px, alternating: odd counts raise the LineShape26 end, even counts
             ' lower the LineShape35 start.
-            Select Case Meters
+            Select Case Streamer_Count
 
                 Case 1
 
-                    LineShape26.Y2 = 386 - AlphaPercent
-                    LineShape35.Y1 = 389 - AlphaPercent
+                    LineShape26.Y2 = 386 - Buoy_Shift
+                    LineShape35.Y1 = 389 - Buoy_Shift
 
 
                 Case 2
 
-                    LineShape26.Y2 = 381 - AlphaPercent
-                    LineShape35.Y1 = 397 - AlphaPercent
+                    LineShape26.Y2 = 381 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
 
                 Case 3
 
-                    LineShape26.Y2 = 370 - AlphaPercent
-                    LineShape35.Y1 = 397 - AlphaPercent
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 397 - Buoy_Shift
 
                 Case 4
 
-                    LineShape26.Y2 = 370 - AlphaPercent
-                    LineShape35.Y1 = 406 - AlphaPercent
+                    LineShape26.Y2 = 370 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
 
                 Case 5
 
-                    LineShape26.Y2 = 360 - AlphaPercent
-                    LineShape35.Y1 = 406 - AlphaPercent
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 406 - Buoy_Shift
 
                 Case 6
 
-                    LineShape26.Y2 = 360 - AlphaPercent
-                    LineShape35.Y1 = 416 - AlphaPercent
+                    LineShape26.Y2 = 360 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
 
                 Case 7
 
-                    LineShape26.Y2 = 350 - AlphaPercent
-                    LineShape35.Y1 = 416 - AlphaPercent
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 416 - Buoy_Shift
 
                 Case 8
 
-                    LineShape26.Y2 = 350 - AlphaPercent
-                    LineShape35.Y1 = 426 - AlphaPercent
+                    LineShape26.Y2 = 350 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
 
                 Case 9
 
-                    LineShape26.Y2 = 340 - AlphaPercent
-                    LineShape35.Y1 = 426 - AlphaPercent
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 426 - Buoy_Shift
 
                 Case 10
 
-                    LineShape26.Y2 = 340 - AlphaPercent
-                    LineShape35.Y1 = 436 - AlphaPercent
+                    LineShape26.Y2 = 340 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
 
                 Case 11
 
-                    LineShape26.Y2 = 330 - AlphaPercent
-                    LineShape35.Y1 = 436 - AlphaPercent
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 436 - Buoy_Shift
 
                 Case 12
 
-                    LineShape26.Y2 = 330 - AlphaPercent
-                    LineShape35.Y1 = 446 - AlphaPercent
+                    LineShape26.Y2 = 330 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
 
                 Case 13
 
-                    LineShape26.Y2 = 320 - AlphaPercent
-                    LineShape35.Y1 = 446 - AlphaPercent
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 446 - Buoy_Shift
 
                 Case 14
 
-                    LineShape26.Y2 = 320 - AlphaPercent
-                    LineShape35.Y1 = 456 - AlphaPercent
+                    LineShape26.Y2 = 320 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
 
                 Case 15
 
-                    LineShape26.Y2 = 310 - AlphaPercent
-                    LineShape35.Y1 = 456 - AlphaPercent
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 456 - Buoy_Shift
 
                 Case 16
 
-                    LineShape26.Y2 = 310 - AlphaPercent
-                    LineShape35.Y1 = 466 - AlphaPercent
+                    LineShape26.Y2 = 310 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
 
                 Case 17
 
-                    LineShape26.Y2 = 300 - AlphaPercent
-                    LineShape35.Y1 = 466 - AlphaPercent
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 466 - Buoy_Shift
 
                 Case 18
 
-                    LineShape26.Y2 = 300 - AlphaPercent
-                    LineShape35.Y1 = 476 - AlphaPercent
+                    LineShape26.Y2 = 300 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
 
                 Case 19
 
-                    LineShape26.Y2 = 290 - AlphaPercent
-                    LineShape35.Y1 = 476 - AlphaPercent
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 476 - Buoy_Shift
 
                 Case 20
 
-                    LineShape26.Y2 = 290 - AlphaPercent
-                    LineShape35.Y1 = 486 - AlphaPercent
+                    LineShape26.Y2 = 290 - Buoy_Shift
+                    LineShape35.Y1 = 486 - Buoy_Shift
 
 
             End Select
@@ -763,11 +760,11 @@ Partial Public Class form1
 
         Head_Shift = FeatherValue.Value * 0.4
 
-        Dim Meters As Integer
+        Dim Streamer_Count As Integer
 
         ' The product is a Double, and storing it in an Integer rounds half to even. A feather of
         ' 10 gives 32.5, stored as 32; a feather of 3 gives 9.75, stored as 10.
-        Dim AlphaPercent As Integer = (FeatherValue.Value * 3.25)
+        Dim Buoy_Shift As Integer = (FeatherValue.Value * 3.25)
 
         If Obstr_PS.Checked = True Then
 
@@ -782,7 +779,7 @@ Partial Public Class form1
         End If
 
 
-        Meters = Streamer_No.Value
+        Streamer_Count = Streamer_No.Value
 
         ' The port side adds the offset instead of subtracting it. Six streamers at feather 10
         ' give 360 + 32 = 392 and 416 + 32 = 448.
@@ -790,108 +787,108 @@ Partial Public Class form1
 
             ' Same count table as the starboard handler. Any count outside 1 to 20 leaves both
             ' lines unchanged.
-            Select Case Meters
+            Select Case Streamer_Count
 
                 Case 1
 
-                    LineShape26.Y2 = 386 + AlphaPercent
-                    LineShape35.Y1 = 389 + AlphaPercent
+                    LineShape26.Y2 = 386 + Buoy_Shift
+                    LineShape35.Y1 = 389 + Buoy_Shift
 
 
                 Case 2
 
-                    LineShape26.Y2 = 381 + AlphaPercent
-                    LineShape35.Y1 = 397 + AlphaPercent
+                    LineShape26.Y2 = 381 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
 
                 Case 3
 
-                    LineShape26.Y2 = 370 + AlphaPercent
-                    LineShape35.Y1 = 397 + AlphaPercent
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 397 + Buoy_Shift
 
                 Case 4
 
-                    LineShape26.Y2 = 370 + AlphaPercent
-                    LineShape35.Y1 = 406 + AlphaPercent
+                    LineShape26.Y2 = 370 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
 
                 Case 5
 
-                    LineShape26.Y2 = 360 + AlphaPercent
-                    LineShape35.Y1 = 406 + AlphaPercent
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 406 + Buoy_Shift
 
                 Case 6
 
-                    LineShape26.Y2 = 360 + AlphaPercent
-                    LineShape35.Y1 = 416 + AlphaPercent
+                    LineShape26.Y2 = 360 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
 
                 Case 7
 
-                    LineShape26.Y2 = 350 + AlphaPercent
-                    LineShape35.Y1 = 416 + AlphaPercent
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 416 + Buoy_Shift
 
                 Case 8
 
-                    LineShape26.Y2 = 350 + AlphaPercent
-                    LineShape35.Y1 = 426 + AlphaPercent
+                    LineShape26.Y2 = 350 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
 
                 Case 9
 
-                    LineShape26.Y2 = 340 + AlphaPercent
-                    LineShape35.Y1 = 426 + AlphaPercent
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 426 + Buoy_Shift
 
                 Case 10
 
-                    LineShape26.Y2 = 340 + AlphaPercent
-                    LineShape35.Y1 = 436 + AlphaPercent
+                    LineShape26.Y2 = 340 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
 
                 Case 11
 
-                    LineShape26.Y2 = 330 + AlphaPercent
-                    LineShape35.Y1 = 436 + AlphaPercent
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 436 + Buoy_Shift
 
                 Case 12
 
-                    LineShape26.Y2 = 330 + AlphaPercent
-                    LineShape35.Y1 = 446 + AlphaPercent
+                    LineShape26.Y2 = 330 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
 
                 Case 13
 
-                    LineShape26.Y2 = 320 + AlphaPercent
-                    LineShape35.Y1 = 446 + AlphaPercent
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 446 + Buoy_Shift
 
                 Case 14
 
-                    LineShape26.Y2 = 320 + AlphaPercent
-                    LineShape35.Y1 = 456 + AlphaPercent
+                    LineShape26.Y2 = 320 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
 
                 Case 15
 
-                    LineShape26.Y2 = 310 + AlphaPercent
-                    LineShape35.Y1 = 456 + AlphaPercent
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 456 + Buoy_Shift
 
                 Case 16
 
-                    LineShape26.Y2 = 310 + AlphaPercent
-                    LineShape35.Y1 = 466 + AlphaPercent
+                    LineShape26.Y2 = 310 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
 
                 Case 17
 
-                    LineShape26.Y2 = 300 + AlphaPercent
-                    LineShape35.Y1 = 466 + AlphaPercent
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 466 + Buoy_Shift
 
                 Case 18
 
-                    LineShape26.Y2 = 300 + AlphaPercent
-                    LineShape35.Y1 = 476 + AlphaPercent
+                    LineShape26.Y2 = 300 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
 
                 Case 19
 
-                    LineShape26.Y2 = 290 + AlphaPercent
-                    LineShape35.Y1 = 476 + AlphaPercent
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 476 + Buoy_Shift
 
                 Case 20
 
-                    LineShape26.Y2 = 290 + AlphaPercent
-                    LineShape35.Y1 = 486 + AlphaPercent
+                    LineShape26.Y2 = 290 + Buoy_Shift
+                    LineShape35.Y1 = 486 + Buoy_Shift
 
 
             End Select
