@@ -32,34 +32,34 @@ Partial Class form1
     Private Sub StreamerDist_X()
         'Feather Vector Calculation
         'Variables
-        Dim StrLL As Double
-        Dim StrL As Double
-        Dim SpurL As Double
+        Dim StreamerLength As Double
+        Dim TowingSpeed As Double
+        Dim LeadinLength As Double
         Dim FeatherV As Double
-        Dim SLRads As Double
-        Dim FeatherVectorSB As Double
-        Dim FeatherVectorPS As Double
+        Dim FeatherRadians As Double
+        Dim LeadinVector As Double
+        Dim CrossCurrent As Double
 
-        StrLL = Streamer_L.Value 'Streamer + Leadin
-        SpurL = Leadin_L.Value 'Spur line length
+        StreamerLength = Streamer_L.Value 'Streamer length
+        LeadinLength = Leadin_L.Value 'Lead-in length
         FeatherV = FeatherValue.Value
-        SLRads = FeatherV * (Math.PI / 180) 'Radians
+        FeatherRadians = FeatherV * (Math.PI / 180) 'Radians
         ' This is the sideways drift of the tail: sin(feather) * (streamer + lead-in). For
         ' example, 10° over 6200 m gives about 1077 m.
-        FeatherVector = Math.Sin(SLRads) * (StrLL + SpurL)
+        FeatherVector = Math.Sin(FeatherRadians) * (StreamerLength + LeadinLength)
         Label52.Text = FormatNumber(FeatherVector, 0)
 
-        'Spur Line Feather
-        SpurL = Leadin_L.Value 'Spur line length
+        'Lead-in Feather
+        LeadinLength = Leadin_L.Value 'Lead-in length
         FeatherV = FeatherValue.Value
-        SLRads = FeatherV * (Math.PI / 180) 'Radians
+        FeatherRadians = FeatherV * (Math.PI / 180) 'Radians
         ' Only the lead-in length is used here, and this result feeds the attack-line sums.
-        FeatherVectorSB = Math.Sin(SLRads) * (SpurL)
-        StrL = NumericUpDown3.Value
+        LeadinVector = Math.Sin(FeatherRadians) * (LeadinLength)
+        TowingSpeed = NumericUpDown3.Value
         FeatherV = FeatherValue.Value
-        SLRads = FeatherV * (Math.PI / 180) 'Radians
-        FeatherVectorPS = Math.Sin(SLRads) * (StrL)
-        Label53.Text = FormatNumber(FeatherVectorPS, 2)
+        FeatherRadians = FeatherV * (Math.PI / 180) 'Radians
+        CrossCurrent = Math.Sin(FeatherRadians) * (TowingSpeed)
+        Label53.Text = FormatNumber(CrossCurrent, 2)
 
         'Streamer Dist in X
         Select Case Streamer_No.Value
@@ -85,13 +85,13 @@ Partial Class form1
         TextBox6.Text = FormatNumber(TextBox4.Text / 1852, 2)
 
         ' This subtracts from the rounded text of TextBox1, not from the unrounded sum.
-        TextBox2.Text = FormatNumber(TextBox1.Text - ((Spur_Line.Value + FeatherVectorSB) + StreamerDist_X_SB), 0)
-        TextBox5.Text = FormatNumber(TextBox4.Text - ((Spur_Line.Value + FeatherVectorSB) + StreamerDist_X_PS), 0)
+        TextBox2.Text = FormatNumber(TextBox1.Text - ((Spur_Line.Value + LeadinVector) + StreamerDist_X_SB), 0)
+        TextBox5.Text = FormatNumber(TextBox4.Text - ((Spur_Line.Value + LeadinVector) + StreamerDist_X_PS), 0)
 
         'Attack Line Space Skipper
-        TextBox9.Text = FormatNumber(((NumericUpDown1.Value + FeatherVectorSB) + StreamerDist_X_SB) + Spur_Line.Value, 0)
+        TextBox9.Text = FormatNumber(((NumericUpDown1.Value + LeadinVector) + StreamerDist_X_SB) + Spur_Line.Value, 0)
         TextBox10.Text = FormatNumber(TextBox9.Text / 1852, 2)
-        TextBox12.Text = FormatNumber(((NumericUpDown2.Value + FeatherVectorSB) + StreamerDist_X_PS) + Spur_Line.Value, 0)
+        TextBox12.Text = FormatNumber(((NumericUpDown2.Value + LeadinVector) + StreamerDist_X_PS) + Spur_Line.Value, 0)
         TextBox11.Text = FormatNumber(TextBox12.Text / 1852, 2)
 
         ' This excludes streamer spread and uses the full-length feather vector.

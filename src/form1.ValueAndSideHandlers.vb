@@ -118,19 +118,19 @@ Partial Public Class form1
     Private Sub Streamer_L_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Streamer_L.ValueChanged
 
 
-        Dim L1 As Double
-        Dim L2 As Double
+        Dim Streamer_Length As Double
+        Dim Leadin_Length As Double
 
 
-        L1 = Streamer_L.Value
-        L2 = Leadin_L.Value
+        Streamer_Length = Streamer_L.Value
+        Leadin_Length = Leadin_L.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
         radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
 
         ' Example: feather 5, streamer 6000 and lead-in 200 give sin 5° × 6200 ≈ 540.4, shown as
         ' 540.
-        FeatherVector = Math.Sin(radians) * (L1 + L2) ' the StreamerLength projected from feather roatation centre to the TowingDirection of the vessel
+        FeatherVector = Math.Sin(radians) * (Streamer_Length + Leadin_Length) ' the StreamerLength projected from feather roatation centre to the TowingDirection of the vessel
 
         Label52.Text = FormatNumber(FeatherVector, 0)
 
@@ -151,17 +151,17 @@ Partial Public Class form1
         If Leadin_L.Value > 0 Then Leadin_L.BackColor = CYAN
 
 
-        Dim L1 As Double
-        Dim L2 As Double
+        Dim Streamer_Length As Double
+        Dim Leadin_Length As Double
 
 
-        L1 = Streamer_L.Value
-        L2 = Leadin_L.Value
+        Streamer_Length = Streamer_L.Value
+        Leadin_Length = Leadin_L.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
         radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
 
-        FeatherVector = Math.Sin(radians) * (L1 + L2) ' the StreamerLength projected from feather roatation centre to the TowingDirection of the vessel
+        FeatherVector = Math.Sin(radians) * (Streamer_Length + Leadin_Length) ' the StreamerLength projected from feather roatation centre to the TowingDirection of the vessel
 
         Label52.Text = FormatNumber(FeatherVector, 0)
 
@@ -557,17 +557,17 @@ Partial Public Class form1
 
         ' Calculate the streamer Component along the centreline
 
-        Dim L1 As Double
-        Dim L2 As Double
+        Dim Streamer_Length As Double
+        Dim Leadin_Length As Double
 
 
-        L1 = Streamer_L.Value
-        L2 = Leadin_L.Value
+        Streamer_Length = Streamer_L.Value
+        Leadin_Length = Leadin_L.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
         radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
 
-        FeatherVector = Math.Sin(radians) * (L1 + L2) ' the StreamerLength projected from feather centre to the direction of the vessel
+        FeatherVector = Math.Sin(radians) * (Streamer_Length + Leadin_Length) ' the StreamerLength projected from feather centre to the direction of the vessel
 
         Label52.Text = FormatNumber(FeatherVector, 0)
 

@@ -20,10 +20,10 @@ Partial Public Class form1
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim D1 As Double
-        Dim D2 As Double
-        Dim DD As Double
-        Dim X1 As Double
+        Dim Leadin_Length As Double
+        Dim Feather_Radians As Double
+        Dim Feather_Angle As Double
+        Dim Streamer_Length As Double
 
         '#############################################################################################
         '
@@ -31,31 +31,31 @@ Partial Public Class form1
         '
         '#############################################################################################
         '
-        X1 = CType(Me.Streamer_L.Value, Double)
-        D1 = CType(Me.Leadin_L.Value, Double)
-        DD = CType(Me.FeatherValue.Value, Double)
-        D2 = DD * (PI / 180)
+        Streamer_Length = Me.Streamer_L.Value
+        Leadin_Length = Me.Leadin_L.Value
+        Feather_Angle = Me.FeatherValue.Value
+        Feather_Radians = Feather_Angle * (PI / 180)
         ' This is the lateral offset of the streamer tail. For example, a 5° feather with 6000
         ' streamer and 400 lead-in gives sin(5°) × 6400 ≈ 557.8, which shows as 558. A negative
         ' feather gives a negative offset.
-        FeatherVector = Math.Sin(D2) * (X1 + D1)
+        FeatherVector = Math.Sin(Feather_Radians) * (Streamer_Length + Leadin_Length)
         Me.Label52.Text = FormatNumber(FeatherVector, 0)
 
-        D1 = CType(Me.Leadin_L.Value, Double)
-        DD = CType(Me.FeatherValue.Value, Double)
-        D2 = DD * (PI / 180)
+        Leadin_Length = Me.Leadin_L.Value
+        Feather_Angle = Me.FeatherValue.Value
+        Feather_Radians = Feather_Angle * (PI / 180)
         ' This uses the lead-in only. With the same example, sin(5°) × 400 ≈ 34.9.
-        FeatherVector_LeadIn = Math.Sin(D2) * (D1)
+        FeatherVector_LeadIn = Math.Sin(Feather_Radians) * (Leadin_Length)
 
-        Dim T1 As Double
-        T1 = CType(Me.NumericUpDown3.Value, Double)
-        DD = CType(Me.FeatherValue.Value, Double)
-        D2 = DD * (PI / 180)
-        Dim TT As Double
+        Dim Towing_Speed As Double
+        Towing_Speed = Me.NumericUpDown3.Value
+        Feather_Angle = Me.FeatherValue.Value
+        Feather_Radians = Feather_Angle * (PI / 180)
+        Dim Cross_Current As Double
         ' The same sine is applied to NumericUpDown3 and shown to 2 decimals, so 100 at 5° shows
         ' 8.72.
-        TT = Math.Sin(D2) * T1
-        Me.Label53.Text = FormatNumber(TT, 2)
+        Cross_Current = Math.Sin(Feather_Radians) * Towing_Speed
+        Me.Label53.Text = FormatNumber(Cross_Current, 2)
 
         '#############################################################################################
         '
@@ -118,26 +118,26 @@ Partial Public Class form1
         '#                                                                                  #
         '####################################################################################
         '
-        Dim Tollip As String
+        Dim Helideck_Pos As String
         ' The stored text must equal one of the four values the helideck handlers save. Any other
         ' text leaves the menu and shapes as the designer set them.
         If RegKeyExists("HKEY_CURRENT_USER\Software\CPA\Helicopter") Then
-            Tollip = RegKeyRead("HKEY_CURRENT_USER\Software\CPA\Helicopter")
-            If (Tollip = "No") Then
+            Helideck_Pos = RegKeyRead("HKEY_CURRENT_USER\Software\CPA\Helicopter")
+            If (Helideck_Pos = "No") Then
                 ' Calling the handler also saves the same value back to the registry.
                 NoHelideckToolStripMenuItem1_Click(sender, e)
             End If
-            If (Tollip = "fw") Then
+            If (Helideck_Pos = "fw") Then
                 ForcastleToolStripMenuItem1_Click(sender, e)
             End If
-            If (Tollip = "mid") Then
+            If (Helideck_Pos = "mid") Then
                 MidshipToolStripMenuItem1_Click(sender, e)
             End If
-            If (Tollip = "aft") Then
+            If (Helideck_Pos = "aft") Then
                 AftToolStripMenuItem1_Click(sender, e)
             End If
         End If
-        Dim Tolp As String
+        Dim Ship_Color As String
         '####################################################################################
         '#                                                                                  #
         '#              Set ship colouring                                                  #
@@ -145,17 +145,17 @@ Partial Public Class form1
         '####################################################################################
         '
         If RegKeyExists("HKEY_CURRENT_USER\Software\CPA\Color") Then
-            Tolp = RegKeyRead("HKEY_CURRENT_USER\Software\CPA\Color")
-            If (Tolp = "Blue") Then
+            Ship_Color = RegKeyRead("HKEY_CURRENT_USER\Software\CPA\Color")
+            If (Ship_Color = "Blue") Then
                 BlueShipToolStripMenuItem_Click(sender, e)
             End If
-            If (Tolp = "Red") Then
+            If (Ship_Color = "Red") Then
                 RedShipToolStripMenuItem_Click(sender, e)
             End If
-            If (Tolp = "Green") Then
+            If (Ship_Color = "Green") Then
                 GreenShipToolStripMenuItem_Click(sender, e)
             End If
-            If (Tolp = "Black") Then
+            If (Ship_Color = "Black") Then
                 BlackShipToolStripMenuItem_Click(sender, e)
             End If
         End If
