@@ -630,7 +630,7 @@ Partial Public Class form1
     ''' Port counterpart of Offset_SB_CheckedChanged: shows the port marker and lines and hides the
     ''' starboard ones.
     ''' </summary>
-    Private Sub Offset_PS_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Offset_PS.CheckedChanged
+    Private Sub Offset_PS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Offset_PS.CheckedChanged
         Label9.Enabled = True
         Offset.Enabled = True
         LineShape101.Visible = True

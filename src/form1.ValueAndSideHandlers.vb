@@ -141,10 +141,10 @@ Partial Public Class form1
     End Sub
 
     ''' <summary>
-    ''' This handler is bound to Leadin_L, not NumericUpDown1. Keep its arithmetic the same as
-    ''' Streamer_L_ValueChanged and FeatherValue_ValueChanged, which compute the same offset.
+    ''' Keep its arithmetic the same as Streamer_L_ValueChanged and FeatherValue_ValueChanged, which
+    ''' compute the same offset.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Leadin_L.ValueChanged
+    Private Sub Leadin_L_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Leadin_L.ValueChanged
 
 
         ' Once positive, the box stays cyan; returning to zero does not restore the colour.
@@ -319,7 +319,7 @@ Partial Public Class form1
 
         If Streamer_No.Value = 1 Then
 
-            ' Checking Feather_PS here raises Feather_PS_CheckedChanged_1 if it was unchecked.
+            ' Checking Feather_PS here raises Feather_PS_CheckedChanged if it was unchecked.
             ' That handler moves the streamers before the layout below is applied.
             Feather_PS.Checked = True
 
@@ -426,7 +426,7 @@ Partial Public Class form1
             MsgBox("Before calling an Obstruction" & vbCr & "you need to deployed some streamers...", 64, "Streamers Missing...")
 
         ElseIf Streamer_No.Value = 1 Then
-            ' Checking Feather_SB raises Feather_SB_CheckedChanged_1 if it was unchecked. The box
+            ' Checking Feather_SB raises Feather_SB_CheckedChanged if it was unchecked. The box
             ' is then disabled, so a single streamer cannot be switched off starboard feathering.
             Feather_SB.Checked = True
             NumericUpDown1.Visible = False
@@ -611,7 +611,7 @@ Partial Public Class form1
     End Sub
 
 
-    Private Sub Feather_SB_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_SB.CheckedChanged
+    Private Sub Feather_SB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_SB.CheckedChanged
 
         ' Buoy_Shift below is a whole pixel offset, rounded half to even. A feather of 10 gives
         ' 32.5, stored as 32.
@@ -756,7 +756,7 @@ Partial Public Class form1
         End If
     End Sub
 
-    Private Sub Feather_PS_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_PS.CheckedChanged
+    Private Sub Feather_PS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feather_PS.CheckedChanged
 
         Head_Shift = FeatherValue.Value * 0.4
 

@@ -492,7 +492,7 @@ Partial Public Class form1
 
     End Sub
 
-    Private Sub Copyright_Click_1(sender As Object, e As EventArgs) Handles Copyright.Click
+    Private Sub Copyright_Click(sender As Object, e As EventArgs) Handles Copyright.Click
         Form2.Visible = True
 
     End Sub
