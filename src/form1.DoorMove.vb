@@ -30,7 +30,7 @@ Partial Public Class form1
         ' For example, FeatherValue 10 gives Head_Shift = 4, so shapes move 4 px. FeatherValue 3
         ' gives Head_Shift = 1.2. The Double result is converted to Integer when assigned to a Point
         ' or a Y property, so 266 - 1.2 lands on 265.
-        Head_Shift = Convert.ToDouble(FeatherValue.Value) * 0.4
+        Head_Shift = FeatherValue.Value * 0.4
 
         ' The starboard branch subtracts Head_Shift, moving shapes up to smaller Y. The port branch
         ' below is the same table with +Head_Shift. Any base number changed here must be changed

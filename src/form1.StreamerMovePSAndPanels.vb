@@ -9,8 +9,8 @@ Partial Public Class form1
     '********************************************************************************
 
     Sub Streamer_Move_PS()
-        Tail_Shift_PS = Convert.ToDouble(FeatherValue.Value) * 3.25
-        Head_Shift_PS = Convert.ToDouble(FeatherValue.Value) * 0.4
+        Tail_Shift_PS = FeatherValue.Value * 3.25
+        Head_Shift_PS = FeatherValue.Value * 0.4
 
         ' The line end, its tail oval and its label all add the same Tail_Shift_PS, so their fixed
         ' offsets (+4, +1, -2) keep them together at any feather. With Tail_Shift_PS = 32.5,

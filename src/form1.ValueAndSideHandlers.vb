@@ -96,8 +96,8 @@ Partial Public Class form1
         Speed = NumericUpDown3.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
-        ' 0.017453292519943295 is π/180, so 30 degrees gives 0.5236 radians.
-        radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
+        ' π/180 is 0.017453292519943295, so 30 degrees gives 0.5236 radians.
+        radians = ang * (Math.PI / 180) ' convert an angle from degree to radians
 
         ' Example: feather 10 at speed 4.5 gives 0.1736 × 4.5 ≈ 0.78. A speed change refreshes
         ' only this label, not the streamer shapes.
@@ -126,7 +126,7 @@ Partial Public Class form1
         Leadin_Length = Leadin_L.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
-        radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
+        radians = ang * (Math.PI / 180) ' convert an angle from degree to radians
 
         ' Example: feather 5, streamer 6000 and lead-in 200 give sin 5° × 6200 ≈ 540.4, shown as
         ' 540.
@@ -159,7 +159,7 @@ Partial Public Class form1
         Leadin_Length = Leadin_L.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
-        radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
+        radians = ang * (Math.PI / 180) ' convert an angle from degree to radians
 
         FeatherVector = Math.Sin(radians) * (Streamer_Length + Leadin_Length) ' the StreamerLength projected from feather roatation centre to the TowingDirection of the vessel
 
@@ -548,7 +548,7 @@ Partial Public Class form1
         Speed = NumericUpDown3.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
-        radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
+        radians = ang * (Math.PI / 180) ' convert an angle from degree to radians
 
         current = Math.Sin(radians) * Speed ' the real value of towing speed on the new direction
 
@@ -565,7 +565,7 @@ Partial Public Class form1
         Leadin_Length = Leadin_L.Value
 
         ang = FeatherValue.Value  'angle is in degree not in radians! must convert it
-        radians = ang * 0.017453292519943295 ' convert an angle from degree to radians
+        radians = ang * (Math.PI / 180) ' convert an angle from degree to radians
 
         FeatherVector = Math.Sin(radians) * (Streamer_Length + Leadin_Length) ' the StreamerLength projected from feather centre to the direction of the vessel
 
