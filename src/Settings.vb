@@ -15,7 +15,7 @@ Friend Module Settings
     Public Function RegKeyExists(ByVal i_RegKey As String) As Boolean
 
         ' Every error, not just a missing value, gives False.
-        On Error GoTo RegKeyDumb
+        On Error GoTo RegKeyFailed
 
         With CreateObject("WScript.Shell")
             Call .RegRead(i_RegKey)
@@ -24,7 +24,7 @@ Friend Module Settings
         RegKeyExists = True
         Exit Function
 
-RegKeyDumb:
+RegKeyFailed:
         RegKeyExists = False
 
     End Function
@@ -41,7 +41,7 @@ RegKeyDumb:
 
     Public Function RegKeyDelete(ByVal i_RegKey As String) As Boolean
 
-        On Error GoTo RegKeyDumb
+        On Error GoTo RegKeyFailed
 
         With CreateObject("WScript.Shell")
             Call .RegDelete(i_RegKey)
@@ -50,7 +50,7 @@ RegKeyDumb:
         RegKeyDelete = True
         Exit Function
 
-RegKeyDumb:
+RegKeyFailed:
         RegKeyDelete = False
 
     End Function

@@ -762,7 +762,7 @@ Partial Public Class form1
 
         Dim HowFast As Integer = 1
 
-        ' Animate the label label. 
+        ' Animate the banner label.
         If Label22.Left >= Me.ClientSize.Width - 50 Then
             ' Restarting at -30 lets the banner slide in from beyond the left edge, and the Y of
             ' 120 keeps it on its own row.
@@ -776,7 +776,7 @@ Partial Public Class form1
 
         Dim HowFast As Integer = 1
 
-        ' Animate the label label. 
+        ' Animate the banner label.
         If Label23.Left >= Me.ClientSize.Width - 50 Then
             ' Row 635 must match the one used in Label23_Click.
             Label23.Location = New Drawing.Point(-30, 635)

@@ -13,7 +13,7 @@ Imports Microsoft.Win32
 Partial Public Class form1
     Inherits System.Windows.Forms.Form
 
-#Region " Streamers Scheme Drag&Drop "
+#Region " Info Boxes "
 
 
     ''' <summary>
